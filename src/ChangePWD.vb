@@ -30,10 +30,10 @@ Public Class ChangePWD
         ' Both boxes are trimmed before comparing, so an empty confirmation box counts as a
         ' mismatch while the first box has text.
         If TxtNewPWDOne.Text.Trim.Trim = TxtNewPWDTwo.Text.Trim Then
-            PicChechPWD.Image = Image.FromFile(PubAppPath & "\image\OK.PNG")
+            PicChechPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\OK.PNG"))
             PicTwo = True
         Else
-            PicChechPWD.Image = Image.FromFile(PubAppPath & "\image\ERR.PNG")
+            PicChechPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\ERR.PNG"))
             PicTwo = False
         End If
     End Sub
@@ -47,10 +47,10 @@ Public Class ChangePWD
         PicOLDPWD.Visible = True
         ' Spaces around the typed old password are ignored by this check.
         If TxtOldPWD.Text.Trim = PubPassWord Then
-            PicOLDPWD.Image = Image.FromFile(PubAppPath & "\image\OK.PNG")
+            PicOLDPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\OK.PNG"))
             PicOne = True
         Else
-            PicOLDPWD.Image = Image.FromFile(PubAppPath & "\image\ERR.PNG")
+            PicOLDPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\ERR.PNG"))
             PicOne = False
         End If
     End Sub

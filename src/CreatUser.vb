@@ -59,12 +59,12 @@ Public Class CreatUser
             ' The old image is disposed before the new one is loaded so its resources are
             ' released. The designer gives it an image, so it is never Nothing here.
             PBUserName.Image.Dispose()
-            PBUserName.Image = Image.FromFile(PubAppPath & "\image\err.png")
+            PBUserName.Image = Image.FromFile(RealPath(PubAppPath & "\image\err.png"))
             TxtUserName.Focus()
         Else
             LabUserNameError.Text = ""
             PBUserName.Image.Dispose()
-            PBUserName.Image = Image.FromFile(PubAppPath & "\image\ok.png")
+            PBUserName.Image = Image.FromFile(RealPath(PubAppPath & "\image\ok.png"))
         End If
     End Sub
     '检查密码
@@ -74,12 +74,12 @@ Public Class CreatUser
         If TxtPassWord1.Text.Trim = TxtPassWord2.Text.Trim And TxtPassWord1.Text.Trim <> "" Then
             LabPassWordError.Text = ""
             PBPassword.Image.Dispose()
-            PBPassword.Image = Image.FromFile(PubAppPath & "\image\ok.png")
+            PBPassword.Image = Image.FromFile(RealPath(PubAppPath & "\image\ok.png"))
             BT保存.Enabled = True
         Else
             LabPassWordError.Text = "密码不一致！"
             PBPassword.Image.Dispose()
-            PBPassword.Image = Image.FromFile(PubAppPath & "\image\err.png")
+            PBPassword.Image = Image.FromFile(RealPath(PubAppPath & "\image\err.png"))
             TxtPassWord1.Focus()
             BT保存.Enabled = False
         End If

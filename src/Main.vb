@@ -92,6 +92,24 @@ Module Main
             MainForm.ShowDialog()
         End If
     End Sub
+    ''' <summary>
+    ''' The path of the file that a Windows-style name names here: backslashes become slashes, and
+    ''' each part is matched without letter case, as Windows matches it. A part that is not found
+    ''' stays as written.
+    ''' </summary>
+    Public Function RealPath(ByVal Name As String) As String
+        Dim Parts() As String = Name.Replace("\", "/").Split("/"c)
+        Dim Path As String = Parts(0)
+        For I As Integer = 1 To Parts.Length - 1
+            Dim Part As String = Parts(I)
+            Dim Found As String = Nothing
+            If Not IO.File.Exists(Path & "/" & Part) And Not IO.Directory.Exists(Path & "/" & Part) And IO.Directory.Exists(Path & "/") Then
+                Found = IO.Directory.GetFileSystemEntries(Path & "/").FirstOrDefault(Function(Entry) String.Equals(IO.Path.GetFileName(Entry), Part, StringComparison.OrdinalIgnoreCase))
+            End If
+            Path = If(Found, Path & "/" & Part)
+        Next
+        Return Path
+    End Function
     '-----------------------------------------------------------------------------
     '***********************身份证合法性检验*************************************
     '-----------------------------------------------------------------------------

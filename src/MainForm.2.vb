@@ -56,8 +56,8 @@ Partial Public Class MainForm
         LabAthInfo.Text = "" : Lab注册证号.Text = ""
         ' Image.FromFile throws if these files are missing from the image folder under the
         ' application path.
-        PICPhoto.Image = Image.FromFile(PubAppPath & "\" & "image" & "\" & "nophoto.png")
-        PIC身份证.Image = Image.FromFile(PubAppPath & "\" & "image" & "\" & "NoID.PNG")
+        PICPhoto.Image = Image.FromFile(RealPath(PubAppPath & "\" & "image" & "\" & "nophoto.png"))
+        PIC身份证.Image = Image.FromFile(RealPath(PubAppPath & "\" & "image" & "\" & "NoID.PNG"))
     End Sub
     Private Sub ShowInfo()
         Cob区县.Text = conn.Get区县列表项(Pub区县代码)

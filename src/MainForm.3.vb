@@ -240,7 +240,7 @@ Partial Public Class MainForm
 
                 ' The lower-case extension still finds the file because Windows file names are
                 ' case-insensitive.
-                PICPhoto.Image = Image.FromFile(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".jpg")
+                PICPhoto.Image = Image.FromFile(RealPath(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".jpg"))
             End If
         Else
             MsgBox("请先输入身份证号后再添加照片！", MsgBoxStyle.Exclamation)
@@ -267,7 +267,7 @@ Partial Public Class MainForm
                     My.Computer.FileSystem.CopyFile(FileNameReturn, PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".JPG", True)
                 End If
 
-                PIC身份证.Image = Image.FromFile(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".jpg")
+                PIC身份证.Image = Image.FromFile(RealPath(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".jpg"))
             End If
         Else
             MsgBox("请先输入身份证号后再添加照片！", MsgBoxStyle.Exclamation)
@@ -278,7 +278,7 @@ Partial Public Class MainForm
             If MsgBox("您确实要删除此学生的照片吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "删除学生照片") = MsgBoxResult.Ok Then
                 PICPhoto.Image.Dispose()
                 My.Computer.FileSystem.DeleteFile(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".JPG")
-                PICPhoto.Image = Image.FromFile(PubAppPath & "\image\nophoto.png")
+                PICPhoto.Image = Image.FromFile(RealPath(PubAppPath & "\image\nophoto.png"))
             End If
         Else
             ' When no photo file exists, the picture box is showing the placeholder image.
@@ -290,7 +290,7 @@ Partial Public Class MainForm
             If MsgBox("您确实要删除此学生的身份证扫描件吗？", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "删除学生身份证扫描件") = MsgBoxResult.Ok Then
                 PIC身份证.Image.Dispose()
                 My.Computer.FileSystem.DeleteFile(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".JPG")
-                PIC身份证.Image = Image.FromFile(PubAppPath & "\image\NoID.png")
+                PIC身份证.Image = Image.FromFile(RealPath(PubAppPath & "\image\NoID.png"))
             End If
         Else
             MsgBox("此为系统默认图片，无法删除", MsgBoxStyle.Exclamation, "删除错误")
@@ -318,15 +318,15 @@ Partial Public Class MainForm
         ' left locked.
         PICPhoto.Image.Dispose()
         If My.Computer.FileSystem.FileExists(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".JPG") Then
-            PICPhoto.Image = Image.FromFile(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".jpg")
+            PICPhoto.Image = Image.FromFile(RealPath(PubPhotoPath & "\" & Txt身份证号.Text.Trim & ".jpg"))
         Else
-            PICPhoto.Image = Image.FromFile(PubAppPath & "\image\nophoto.png")
+            PICPhoto.Image = Image.FromFile(RealPath(PubAppPath & "\image\nophoto.png"))
         End If
         PIC身份证.Image.Dispose()
         If My.Computer.FileSystem.FileExists(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".JPG") Then
-            PIC身份证.Image = Image.FromFile(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".jpg")
+            PIC身份证.Image = Image.FromFile(RealPath(PubScanPath & "\ID" & Txt身份证号.Text.Trim & ".jpg"))
         Else
-            PIC身份证.Image = Image.FromFile(PubAppPath & "\image\NoID.PNG")
+            PIC身份证.Image = Image.FromFile(RealPath(PubAppPath & "\image\NoID.PNG"))
         End If
     End Sub
     Private Sub DGV注册信息_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV注册信息.DoubleClick

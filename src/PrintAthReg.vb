@@ -283,10 +283,10 @@ Public Class PrintAthReg
             mySheet.Cells(8, 2).Value = LineN(5).Trim
 
             ''证件读取
-            If My.Computer.FileSystem.FileExists(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
+            If My.Computer.FileSystem.FileExists(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
                 ' Exactly one picture is inserted per card, either the scan or the noId.png
                 ' placeholder, so that the counter stays in step with the picture numbering.
-                mySheet.Pictures.Insert(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
+                mySheet.Pictures.Insert(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
             Else
                 ''没有证件照片，添加默认照片
                 mySheet.Pictures.Insert(PubAppPath & "\image\noId.png")
@@ -356,8 +356,8 @@ Public Class PrintAthReg
             mySheet.Cells(8, 5).Value = LineN(5).Trim
 
             '证件读取
-            If My.Computer.FileSystem.FileExists(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
-                mySheet.Pictures.Insert(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
+            If My.Computer.FileSystem.FileExists(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
+                mySheet.Pictures.Insert(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
             Else
                 ''没有证件照片，添加默认照片
                 mySheet.Pictures.Insert(PubAppPath & "\image\noId.png")
@@ -438,8 +438,8 @@ Public Class PrintAthReg
             mySheet.Cells(18, 2).Value = LineN(5).Trim
 
             ''证件读取
-            If My.Computer.FileSystem.FileExists(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
-                mySheet.Pictures.Insert(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
+            If My.Computer.FileSystem.FileExists(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
+                mySheet.Pictures.Insert(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
             Else
                 ''没有证件照片，添加默认照片
                 mySheet.Pictures.Insert(PubAppPath & "\image\noId.png")
@@ -532,8 +532,8 @@ Public Class PrintAthReg
             mySheet.Cells(18, 5).Value = LineN(5).Trim
 
             ''证件读取
-            If My.Computer.FileSystem.FileExists(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
-                mySheet.Pictures.Insert(PubAppPath & "\picture\scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
+            If My.Computer.FileSystem.FileExists(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG") Then
+                mySheet.Pictures.Insert(PubAppPath & "\Picture\Scan\" & LineN(7).Trim + "\" & LineN(2) & "\" & "ID" & LineN(6).Trim & ".JPG")
             Else
                 ''没有证件照片，添加默认照片
                 mySheet.Pictures.Insert(PubAppPath & "\image\noId.png")

@@ -1436,3 +1436,45 @@ Partial Public Class 运动员注册DataSet1
         End Property
     End Class
 End Class
+
+Namespace 运动员注册DataSet1TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve 注册信息.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class 注册信息TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overridable Function Fill(ByVal dataTable As 运动员注册DataSet1.注册信息DataTable) As Integer
+            Dim adapter As Global.System.Data.OleDb.OleDbDataAdapter = New Global.System.Data.OleDb.OleDbDataAdapter("SELECT 注册ID, 身份证号, 其它证件, 区县代码, 姓名, 性别, 注册证号, 项目代码, 选手类型, 学校代码, 骨龄检测, 申请人ID, 申请日期, 申请年限, 审批人ID, 审核日期, 有效日期, 制证人ID, 制证日期, 变更记录, 审核状态, 审核结果 FROM 注册信息", Me.Connection.ConnectionString)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace
