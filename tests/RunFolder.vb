@@ -1,0 +1,100 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test runs in a run folder of its own, as the program is started from one: the image folder,
+''' the print template and a fresh copy of the shipped database, with ConnAC opened on it as Main
+''' opens it.
+''' </summary>
+Public MustInherit Class RunFolder
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "运动员注册-" & Guid.NewGuid.ToString("N"))
+
+    Protected Sub New()
+        Dim Shipped As String = AppDomain.CurrentDomain.BaseDirectory
+        IO.Directory.CreateDirectory(Folder & "/image")
+        For Each File As String In IO.Directory.GetFiles(Shipped & "/image")
+            IO.File.Copy(File, Folder & "/image/" & IO.Path.GetFileName(File))
+        Next
+        IO.File.Copy(Shipped & "/打印模板.xls", Folder & "/打印模板.xls")
+        IO.File.Copy(Shipped & "/运动员注册.mdb", Folder & "/运动员注册.mdb")
+        ' What one start of the program begins with.
+        PubAppPath = Folder
+        PubACDBName = PubAppPath & "\运动员注册.MDB"
+        PubLoginOK = False : PubAthGUID = "" : PubUserID = "" : PubAdmID = ""
+        PubCHKName = "" : PubCHKID = "" : PubCHKPWD = "" : PubQXSCHOOL = "和平区"
+        Pub身份证号 = "" : Pub注册证号 = "" : Pub审核状态 = False : Pub审核结果 = False
+        conn = New ConnAC(PubACDBName, PubACPassWord)
+    End Sub
+
+    ''' <summary>Logs in through the login window, as Main does before it opens the main window.</summary>
+    Protected Shared Sub LogIn(ByVal User As String, ByVal Password As String)
+        Dim Window As New Login
+        Window.Show()
+        Window.CobUserNameList.SelectedItem = User
+        Window.TxtPassWord.Text = Password
+        Window.BTLogin.PerformClick()
+        Assert.True(PubLoginOK, "登录失败：" & User)
+    End Sub
+
+    ''' <summary>Logs in and opens the main window, as Main does.</summary>
+    Protected Shared Function OpenMainForm(Optional ByVal User As String = "Administrator", Optional ByVal Password As String = "admin") As MainForm
+        LogIn(User, Password)
+        Dim Window As MainForm = 运动员注册.My.MyProject.Forms.MainForm
+        Window.Show()
+        Return Window
+    End Function
+
+    ''' <summary>Runs a private event handler of a form, as its event would.</summary>
+    Protected Shared Sub Raise(ByVal Target As Object, ByVal Handler As String, ByVal Sender As Object, ByVal Args As EventArgs)
+        Target.GetType.GetMethod(Handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {Sender, Args})
+    End Sub
+
+    ''' <summary>What the test's database holds, read apart from the program.</summary>
+    Protected Function Rows(ByVal Sql As String) As DataRowCollection
+        Dim Table As New DataTable
+        Using Database As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Folder & "/运动员注册.mdb;BinaryGUID=False")
+            Call New Mono.Data.Sqlite.SqliteDataAdapter(Sql, Database).Fill(Table)
+        End Using
+        Return Table.Rows
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList
+            Open.Dispose()
+        Next
+        IO.Directory.Delete(Folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' Answers the message boxes shown while it is in use, the first with the first answer given and so
+''' on, the last answer for all the rest, and keeps their texts.
+''' </summary>
+Public Class MessageBoxes
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of String)
+    Private WithEvents Clock As New Timer With {.Interval = 20, .Enabled = True}
+
+    Public Sub New(ByVal ParamArray Answers() As String)
+        For Each Answer As String In If(Answers.Length = 0, {"OK"}, Answers)
+            Me.Answers.Enqueue(Answer)
+        Next
+    End Sub
+
+    Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.GetType.Name = "MessageBoxForm").ToList
+            Texts.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box)))
+            Dim Answer As String = If(Answers.Count > 1, Answers.Dequeue, Answers.Peek)
+            Box.Controls.OfType(Of Button).First(Function(B) B.Text = Answer).PerformClick()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clock.Dispose()
+    End Sub
+End Class
