@@ -1273,7 +1273,6 @@ Partial Class MainForm
         Me.BT审核.TabIndex = 29
         Me.BT审核.Text = "审核"
         Me.BT审核.UseVisualStyleBackColor = False
-        Me.BT审核.Visible = False
         '
         'Grp审核
         '

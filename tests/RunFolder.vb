@@ -23,7 +23,7 @@ Public MustInherit Class RunFolder
         ' What one start of the program begins with.
         PubAppPath = Folder
         PubACDBName = PubAppPath & "\运动员注册.MDB"
-        PubLoginOK = False : PubAthGUID = "" : PubUserID = "" : PubAdmID = ""
+        PubLoginOK = False : PubSchoolFlag = False : PubAthGUID = "" : PubUserID = "" : PubAdmID = ""
         PubCHKName = "" : PubCHKID = "" : PubCHKPWD = "" : PubQXSCHOOL = "和平区"
         Pub身份证号 = "" : Pub注册证号 = "" : Pub审核状态 = False : Pub审核结果 = False
         conn = New ConnAC(PubACDBName, PubACPassWord)

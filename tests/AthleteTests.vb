@@ -1,0 +1,125 @@
+Imports System.ComponentModel
+
+Public Class AthleteTests
+    Inherits RunFolder
+
+    ''' <summary>Types an athlete into the main window; leaving the ID box validates it.</summary>
+    Private Shared Sub Enter(ByVal Window As MainForm, ByVal 学号 As String, ByVal 身份证号 As String, ByVal 姓名 As String)
+        Window.Txt学号.Text = 学号
+        Window.Txt身份证号.Text = 身份证号
+        Dim Leave As New CancelEventArgs
+        Raise(Window, "Txt身份证号_Validating", Window.Txt身份证号, Leave)
+        Assert.False(Leave.Cancel)
+        Raise(Window, "Txt身份证号_Validated", Window.Txt身份证号, EventArgs.Empty)
+        Window.Txt姓名.Text = 姓名
+    End Sub
+
+    ''' <summary>Two saved athletes: a boy with a 15-digit ID and a girl with an 18-digit one.</summary>
+    Private Shared Function TwoAthletes() As MainForm
+        Dim Window As MainForm = OpenMainForm()
+        Enter(Window, "2026001", "120101900101123", "张三")
+        Window.BTSaveAthReg.PerformClick()
+        Enter(Window, "2026002", "11010519491231002X", "李四")
+        Window.BTSaveAthReg.PerformClick()
+        Return Window
+    End Function
+
+    <Fact>
+    Public Sub 保存两名运动员并覆盖其中一名()
+        Dim Window As MainForm = TwoAthletes()
+        Assert.Equal("新记录保存成功！", Window.STBOptionInfo.Text)
+        Dim Saved As DataRowCollection = Rows("Select * from 注册信息 order by 学号")
+        Assert.Equal(2, Saved.Count)
+        ' The 15-digit number was made into 18 digits, and the sex follows from it.
+        Assert.Equal("120101199001011239", Saved(0)("身份证号"))
+        Assert.Equal("男", Saved(0)("性别"))
+        Assert.Equal("女", Saved(1)("性别"))
+        Assert.Equal("TJ-小学-01-" & Year(Now) & "-XXXX", Saved(0)("注册证号"))
+        Assert.Equal(2, Window.DGV注册信息.Rows.Count)
+
+        Enter(Window, "2026001", "120101199001011239", "张三丰")
+        Window.Txt身高.Text = "175.5"
+        Using Boxes As New MessageBoxes("Yes")
+            Window.BTSaveAthReg.PerformClick()
+            Assert.Contains("要覆盖吗", Boxes.Texts.Single)
+        End Using
+        Assert.Equal("已经成功覆盖原有记录！", Window.STBOptionInfo.Text)
+        Assert.Equal("张三丰", Rows("Select 姓名 from 注册信息 where 学号='2026001'").Cast(Of DataRow).Single()(0))
+        Assert.Equal(175.5, Rows("Select 身高 from 运动员其它信息 o join 注册信息 r on r.注册ID = o.注册ID where r.学号='2026001'")(0)(0))
+        Assert.Equal(2, Rows("Select * from 运动员其它信息").Count)
+    End Sub
+
+    <Fact>
+    Public Sub 双击列表显示那条记录()
+        Dim Window As MainForm = TwoAthletes()
+        Dim Row As DataGridViewRow = Window.DGV注册信息.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(4).Value = "张三")
+        Window.DGV注册信息.ClearSelection()
+        Row.Selected = True
+        Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
+        Assert.Equal("张三", Window.Txt姓名.Text)
+        Assert.Equal("2026001", Window.Txt学号.Text)
+        Assert.Equal("120101199001011239", Window.Txt身份证号.Text)
+        Assert.Equal("【待审核】", Window.LabAthInfo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 身份证号不合法时不能离开()
+        Dim Window As MainForm = OpenMainForm()
+        For Each Wrong As String() In {({"1101051949123100", "位数不正确"}),
+                                        ({"110105194912310021", "身份证号输入有误"}),
+                                        ({"11010519491231A02X", "数据格式"}),
+                                        ({"120101901301123", "月份输入有误"}),
+                                        ({"120101910229123", "日期输入有误"})}
+            Window.Txt身份证号.Text = Wrong(0)
+            Dim Leave As New CancelEventArgs
+            Raise(Window, "Txt身份证号_Validating", Window.Txt身份证号, Leave)
+            Assert.True(Leave.Cancel, Wrong(0))
+            Assert.Contains(Wrong(1), Window.errp.GetError(Window.Txt身份证号))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub 审核通过一名未通过另一名()
+        Dim Window As MainForm = TwoAthletes()
+        ' The girl saved last is shown. No reviewer is chosen yet, so one is asked for.
+        Using Boxes As New MessageBoxes
+            Window.BT审核.PerformClick()
+            Assert.Contains("请选择审核人", Boxes.Texts.Single)
+        End Using
+        Assert.False(Window.BT通过.Enabled)
+        Window.BT审核人.PerformClick()
+        Assert.Equal("操作员", Window.Cob审核人列表.SelectedItem)
+        Window.Txt审核人密码.Text = "123456"
+        Raise(Window, "Txt审核人密码_KeyPress", Window.Txt审核人密码, New KeyPressEventArgs(Chr(13)))
+        Assert.True(Window.BT通过.Enabled)
+        Assert.Equal("TJ-小学-01-" & Year(Now) & "-0001", Window.TxtNew注册证号.Text)
+        Window.BT全部正确.PerformClick()
+        Window.BT通过.PerformClick()
+        Dim Passed As DataRow = Rows("Select * from 注册信息 where 姓名='李四'")(0)
+        Assert.True(Passed("审核状态") And Passed("审核结果"))
+        Assert.Equal("TJ-小学-01-" & Year(Now) & "-0001", Passed("注册证号"))
+        Assert.Equal(Now.AddYears(1).AddDays(-1).Date, CDate(Passed("有效日期")).Date)
+
+        Dim Boy As DataGridViewRow = Window.DGV注册信息.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(4).Value = "张三")
+        Window.DGV注册信息.ClearSelection()
+        Boy.Selected = True
+        Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
+        Window.BT审核.PerformClick()
+        Window.BT未通过.PerformClick()
+        Dim Failed As DataRow = Rows("Select * from 注册信息 where 姓名='张三'")(0)
+        Assert.True(Failed("审核状态"))
+        Assert.False(Failed("审核结果"))
+        Assert.Equal("【未通过】", Window.LabAthInfo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 删除记录连同其它信息()
+        Dim Window As MainForm = TwoAthletes()
+        Using Boxes As New MessageBoxes("Yes")
+            Window.BT删除.PerformClick()
+        End Using
+        Assert.Equal("张三", Rows("Select 姓名 from 注册信息")(0)(0))
+        Assert.Equal(1, Rows("Select * from 运动员其它信息").Count)
+        Assert.Equal(1, Window.DGV注册信息.Rows.Count)
+    End Sub
+End Class
