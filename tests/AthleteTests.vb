@@ -3,27 +3,6 @@ Imports System.ComponentModel
 Public Class AthleteTests
     Inherits RunFolder
 
-    ''' <summary>Types an athlete into the main window; leaving the ID box validates it.</summary>
-    Private Shared Sub Enter(ByVal Window As MainForm, ByVal 学号 As String, ByVal 身份证号 As String, ByVal 姓名 As String)
-        Window.Txt学号.Text = 学号
-        Window.Txt身份证号.Text = 身份证号
-        Dim Leave As New CancelEventArgs
-        Raise(Window, "Txt身份证号_Validating", Window.Txt身份证号, Leave)
-        Assert.False(Leave.Cancel)
-        Raise(Window, "Txt身份证号_Validated", Window.Txt身份证号, EventArgs.Empty)
-        Window.Txt姓名.Text = 姓名
-    End Sub
-
-    ''' <summary>Two saved athletes: a boy with a 15-digit ID and a girl with an 18-digit one.</summary>
-    Private Shared Function TwoAthletes() As MainForm
-        Dim Window As MainForm = OpenMainForm()
-        Enter(Window, "2026001", "120101900101123", "张三")
-        Window.BTSaveAthReg.PerformClick()
-        Enter(Window, "2026002", "11010519491231002X", "李四")
-        Window.BTSaveAthReg.PerformClick()
-        Return Window
-    End Function
-
     <Fact>
     Public Sub 保存两名运动员并覆盖其中一名()
         Dim Window As MainForm = TwoAthletes()
@@ -39,7 +18,7 @@ Public Class AthleteTests
 
         Enter(Window, "2026001", "120101199001011239", "张三丰")
         Window.Txt身高.Text = "175.5"
-        Using Boxes As New MessageBoxes("Yes")
+        Using Boxes As New Dialogs("Yes")
             Window.BTSaveAthReg.PerformClick()
             Assert.Contains("要覆盖吗", Boxes.Texts.Single)
         End Using
@@ -52,10 +31,7 @@ Public Class AthleteTests
     <Fact>
     Public Sub 双击列表显示那条记录()
         Dim Window As MainForm = TwoAthletes()
-        Dim Row As DataGridViewRow = Window.DGV注册信息.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(4).Value = "张三")
-        Window.DGV注册信息.ClearSelection()
-        Row.Selected = True
-        Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
+        Show(Window, "张三")
         Assert.Equal("张三", Window.Txt姓名.Text)
         Assert.Equal("2026001", Window.Txt学号.Text)
         Assert.Equal("120101199001011239", Window.Txt身份证号.Text)
@@ -82,7 +58,7 @@ Public Class AthleteTests
     Public Sub 审核通过一名未通过另一名()
         Dim Window As MainForm = TwoAthletes()
         ' The girl saved last is shown. No reviewer is chosen yet, so one is asked for.
-        Using Boxes As New MessageBoxes
+        Using Boxes As New Dialogs
             Window.BT审核.PerformClick()
             Assert.Contains("请选择审核人", Boxes.Texts.Single)
         End Using
@@ -100,10 +76,7 @@ Public Class AthleteTests
         Assert.Equal("TJ-小学-01-" & Year(Now) & "-0001", Passed("注册证号"))
         Assert.Equal(Now.AddYears(1).AddDays(-1).Date, CDate(Passed("有效日期")).Date)
 
-        Dim Boy As DataGridViewRow = Window.DGV注册信息.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(4).Value = "张三")
-        Window.DGV注册信息.ClearSelection()
-        Boy.Selected = True
-        Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
+        Show(Window, "张三")
         Window.BT审核.PerformClick()
         Window.BT未通过.PerformClick()
         Dim Failed As DataRow = Rows("Select * from 注册信息 where 姓名='张三'")(0)
@@ -115,7 +88,7 @@ Public Class AthleteTests
     <Fact>
     Public Sub 删除记录连同其它信息()
         Dim Window As MainForm = TwoAthletes()
-        Using Boxes As New MessageBoxes("Yes")
+        Using Boxes As New Dialogs("Yes")
             Window.BT删除.PerformClick()
         End Using
         Assert.Equal("张三", Rows("Select 姓名 from 注册信息")(0)(0))

@@ -1,3 +1,4 @@
+Imports System.ComponentModel
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -47,6 +48,34 @@ Public MustInherit Class RunFolder
         Return Window
     End Function
 
+    ''' <summary>Types an athlete into the main window; leaving the ID box validates it.</summary>
+    Protected Shared Sub Enter(ByVal Window As MainForm, ByVal 学号 As String, ByVal 身份证号 As String, ByVal 姓名 As String)
+        Window.Txt学号.Text = 学号
+        Window.Txt身份证号.Text = 身份证号
+        Dim Leave As New CancelEventArgs
+        Raise(Window, "Txt身份证号_Validating", Window.Txt身份证号, Leave)
+        Assert.False(Leave.Cancel)
+        Raise(Window, "Txt身份证号_Validated", Window.Txt身份证号, EventArgs.Empty)
+        Window.Txt姓名.Text = 姓名
+    End Sub
+
+    ''' <summary>The main window with two saved athletes: a boy with a 15-digit ID and a girl with an 18-digit one.</summary>
+    Protected Shared Function TwoAthletes() As MainForm
+        Dim Window As MainForm = OpenMainForm()
+        Enter(Window, "2026001", "120101900101123", "张三")
+        Window.BTSaveAthReg.PerformClick()
+        Enter(Window, "2026002", "11010519491231002X", "李四")
+        Window.BTSaveAthReg.PerformClick()
+        Return Window
+    End Function
+
+    ''' <summary>Shows the athlete of a row of the grid, as a double-click on it does.</summary>
+    Protected Shared Sub Show(ByVal Window As MainForm, ByVal 姓名 As String)
+        Window.DGV注册信息.ClearSelection()
+        Window.DGV注册信息.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(4).Value = 姓名).Selected = True
+        Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
+    End Sub
+
     ''' <summary>Runs a private event handler of a form, as its event would.</summary>
     Protected Shared Sub Raise(ByVal Target As Object, ByVal Handler As String, ByVal Sender As Object, ByVal Args As EventArgs)
         Target.GetType.GetMethod(Handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {Sender, Args})
@@ -70,10 +99,11 @@ Public MustInherit Class RunFolder
 End Class
 
 ''' <summary>
-''' Answers the message boxes shown while it is in use, the first with the first answer given and so
-''' on, the last answer for all the rest, and keeps their texts.
+''' Answers the dialogs shown while it is in use, the first with the first answer given and so on,
+''' the last answer for all the rest, and keeps the texts of the message boxes. A message box is
+''' answered with the text of a button, a file dialog with the name of a file.
 ''' </summary>
-Public Class MessageBoxes
+Public Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
@@ -87,10 +117,16 @@ Public Class MessageBoxes
     End Sub
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
-        For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.GetType.Name = "MessageBoxForm").ToList
-            Texts.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box)))
+        For Each Shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.Modal).ToList
             Dim Answer As String = If(Answers.Count > 1, Answers.Dequeue, Answers.Peek)
-            Box.Controls.OfType(Of Button).First(Function(B) B.Text = Answer).PerformClick()
+            Dim Buttons As IEnumerable(Of Button) = Shown.Controls.OfType(Of Button)()
+            If Shown.GetType.Name = "MessageBoxForm" Then
+                Texts.Add(CStr(Shown.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Shown)))
+                Buttons.First(Function(B) B.Text = Answer).PerformClick()
+            Else
+                Shown.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Answer
+                Buttons.First(Function(B) B.Text = "Save" Or B.Text = "Open").PerformClick()
+            End If
         Next
     End Sub
 

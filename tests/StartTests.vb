@@ -5,7 +5,7 @@ Public Class StartTests
     Public Sub 没有数据库文件时提示并结束()
         IO.File.Delete(Folder & "/运动员注册.mdb")
         conn = Nothing
-        Using Boxes As New MessageBoxes
+        Using Boxes As New Dialogs
             Main.main()
             Assert.Contains("数据库文件不存在", Boxes.Texts.Single)
         End Using
@@ -35,7 +35,7 @@ Public Class StartTests
         Window.Show()
         Window.CobUserNameList.SelectedItem = "操作员"
         Window.TxtPassWord.Text = "admin"
-        Using Boxes As New MessageBoxes
+        Using Boxes As New Dialogs
             Window.BTLogin.PerformClick()
             Assert.Contains("密码错误", Boxes.Texts.Single)
         End Using

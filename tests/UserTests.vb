@@ -1,0 +1,134 @@
+Imports System.ComponentModel
+
+Public Class UserTests
+    Inherits RunFolder
+
+    ''' <summary>Fills the new-user window up to its save button.</summary>
+    Private Shared Function NewUser(ByVal Name As String, ByVal Password As String, ByVal Confirm As String) As CreatUser
+        Dim Window As New CreatUser
+        Window.Show()
+        Window.TxtUserName.Text = Name
+        Raise(Window, "TxtUserName_Validating", Window.TxtUserName, New CancelEventArgs)
+        Window.TxtPassWord1.Text = Password
+        Window.TxtPassWord2.Text = Confirm
+        Raise(Window, "TxtPasesWord2_Validating", Window.TxtPassWord2, New CancelEventArgs)
+        Return Window
+    End Function
+
+    <Fact>
+    Public Sub 新建有密码保护的用户并以其登录()
+        Dim Window As CreatUser = NewUser("王老师", "pw1", "pw1")
+        Window.CHB密码保护.Checked = True
+        Raise(Window, "CHB密码保护_Click", Window.CHB密码保护, EventArgs.Empty)
+        Window.TxtAnswer1.Text = " 天津 "
+        Window.TxtAnswer2.Text = "王芳"
+        Window.TxtAnswer3.Text = "实验小学"
+        Using Boxes As New Dialogs
+            Window.BT保存.PerformClick()
+            Assert.Equal("保存成功!", Boxes.Texts.Single)
+        End Using
+        Dim Saved As DataRow = Rows("Select * from 用户表 where 用户名='王老师'")(0)
+        Assert.Equal("操作员", Saved("用户级别"))
+        Assert.True(Saved("密码保护"))
+        Assert.Equal({"01", "天津", "02", "王芳", "03", "实验小学"}, {Saved("问题1代码"), Saved("问题1答案"), Saved("问题2代码"), Saved("问题2答案"), Saved("问题3代码"), Saved("问题3答案")})
+        LogIn("王老师", "pw1")
+        Assert.Equal("操作员", PubCurUserType)
+        Assert.Equal(Saved("用户ID").ToString, PubUserID)
+    End Sub
+
+    <Fact>
+    Public Sub 用户名已存在或密码不一致时不能保存()
+        Dim Window As CreatUser = NewUser("操作员", "pw1", "pw2")
+        Assert.Equal("用户名已经存在在！", Window.LabUserNameError.Text)
+        Assert.Equal("密码不一致！", Window.LabPassWordError.Text)
+        Assert.False(Window.BT保存.Enabled)
+        ' The check leaves the user table being read; another name is still saved.
+        Window = NewUser("赵老师", "pw1", "pw1")
+        Assert.Equal("", Window.LabUserNameError.Text)
+        Using Boxes As New Dialogs
+            Window.BT保存.PerformClick()
+        End Using
+        Assert.Equal(3, Rows("Select * from 用户表").Count)
+    End Sub
+
+    <Fact>
+    Public Sub 回答密码保护问题找回密码()
+        conn.SaveUser("王老师", "pw1", True, "01-您的出生地是？", "02-您母亲的姓名是？", "04-您最喜欢的运动是？", "天津", "王芳", "篮球")
+        Dim Login As New Login
+        Login.Show()
+        Login.CobUserNameList.SelectedItem = "王老师"
+        Dim Window As New LocaPWD
+        Window.Show()
+        Assert.Equal({"01-您的出生地是？", "02-您母亲的姓名是？", "04-您最喜欢的运动是？"}, {Window.LabQuestion1.Text, Window.LabQuestion2.Text, Window.LabQuestion3.Text})
+        Window.TxtAnswer1.Text = "天津 "
+        Window.TxtAnswer2.Text = "王芳"
+        Window.TxtAnswer3.Text = "足球"
+        Window.BT找回密码.PerformClick()
+        Assert.DoesNotContain("pw1", Window.LabResult.Text)
+        Window.TxtAnswer3.Text = "篮球"
+        Window.BT找回密码.PerformClick()
+        Assert.Equal("您的密码是：pw1", Window.LabResult.Text)
+
+        Login.CobUserNameList.SelectedItem = "操作员"
+        Window = New LocaPWD
+        Window.Show()
+        Assert.Contains("没有设置密码保护", Window.LabResult.Text)
+        Assert.False(Window.BT找回密码.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub 修改密码()
+        LogIn("操作员", "123456")
+        Dim Window As New ChangePWD
+        Window.Show()
+        Window.TxtOldPWD.Text = "12345"
+        Assert.True(Window.PicOLDPWD.Visible)
+        Window.TxtNewPWDOne.Text = "abc"
+        Window.TxtNewPWDTwo.Text = "abc"
+        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
+        Assert.False(Window.BT保存密码.Enabled)
+        Window.TxtOldPWD.Text = "123456"
+        Window.TxtNewPWDTwo.Text = "abd"
+        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
+        Assert.False(Window.BT保存密码.Enabled)
+        Window.TxtNewPWDTwo.Text = "abc"
+        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
+        Assert.True(Window.BT保存密码.Enabled)
+        Using Boxes As New Dialogs
+            Window.BT保存密码.PerformClick()
+            Assert.Equal("密码修改成功！", Boxes.Texts.Single)
+        End Using
+        LogIn("操作员", "abc")
+    End Sub
+
+    <Fact>
+    Public Sub 删除用户要其密码且其运动员归管理员()
+        LogIn("操作员", "123456")
+        conn.SaveNewAthRegInfo()
+        LogIn("Administrator", "admin")
+        Dim Window As New DelUser
+        Window.Show()
+        Dim Reviewer As ListViewItem = Window.LvwUserList.Items.Cast(Of ListViewItem).First(Function(I) I.SubItems(1).Text = "操作员")
+        Reviewer.Selected = True
+        Raise(Window, "LvwUserList_DoubleClick", Window.LvwUserList, EventArgs.Empty)
+        Window.TxtDelUserPWD.Text = "admin"
+        Using Boxes As New Dialogs
+            Window.BT删除用户.PerformClick()
+            Assert.Equal("密码不正确！", Boxes.Texts.Single)
+        End Using
+        Window.TxtDelUserPWD.Text = "123456"
+        Using Boxes As New Dialogs
+            Window.BT删除用户.PerformClick()
+        End Using
+        Assert.Equal({"Administrator"}, Window.LvwUserList.Items.Cast(Of ListViewItem).Select(Function(I) I.SubItems(1).Text))
+        Dim Athlete As DataRow = Rows("Select * from 注册信息")(0)
+        Assert.Equal(Athlete("管理员ID"), Athlete("创建人ID"))
+
+        Window.LvwUserList.Items(0).Selected = True
+        Using Boxes As New Dialogs
+            Raise(Window, "LvwUserList_DoubleClick", Window.LvwUserList, EventArgs.Empty)
+            Assert.Contains("不能删除", Boxes.Texts.Single)
+        End Using
+        Assert.False(Window.BT删除用户.Enabled)
+    End Sub
+End Class
