@@ -99,8 +99,8 @@ INSERT INTO 区县 VALUES ('01', '和平区'), ('02', '河东区'), ('03', '河�
 INSERT INTO 选手类型 VALUES ('01', '小学'), ('02', '中学'), ('03', '大学'), ('04', '高职'), ('05', '独立');
 INSERT INTO 注册项目 VALUES ('01', '田径', 'TJ'), ('02', '游泳', 'YY'), ('03', '篮球', 'LQ'), ('04', '足球', 'ZQ'), ('05', '排球', 'PQ'), ('06', '乒乓球', 'PP');
 -- One primary and one secondary school in each district, coded district code and serial.
-INSERT INTO 小学 SELECT 区县代码 || '01', 区县代码, 区县 || '实验小学' FROM 区县;
-INSERT INTO 中学 SELECT 区县代码 || '01', 区县代码, 区县 || '第一中学' FROM 区县;
+INSERT INTO 小学 SELECT 区县代码 || '01', 区县代码, '实验小学' FROM 区县;
+INSERT INTO 中学 SELECT 区县代码 || '01', 区县代码, '第一中学' FROM 区县;
 INSERT INTO 大学 VALUES ('01', '天津大学'), ('02', '南开大学');
 INSERT INTO 高职 VALUES ('01', '天津职业大学');
 INSERT INTO 独立 VALUES ('01', '天津大学仁爱学院');

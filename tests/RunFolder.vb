@@ -14,15 +14,20 @@ Public MustInherit Class RunFolder
     Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "运动员注册-" & Guid.NewGuid.ToString("N"))
 
     Protected Sub New()
+        Start(Folder)
+    End Sub
+
+    ''' <summary>Makes a run folder and starts the program's state there as Main does.</summary>
+    Protected Shared Sub Start(ByVal RunFolder As String)
         Dim Shipped As String = AppDomain.CurrentDomain.BaseDirectory
-        IO.Directory.CreateDirectory(Folder & "/image")
+        IO.Directory.CreateDirectory(RunFolder & "/image")
         For Each File As String In IO.Directory.GetFiles(Shipped & "/image")
-            IO.File.Copy(File, Folder & "/image/" & IO.Path.GetFileName(File))
+            IO.File.Copy(File, RunFolder & "/image/" & IO.Path.GetFileName(File))
         Next
-        IO.File.Copy(Shipped & "/打印模板.xls", Folder & "/打印模板.xls")
-        IO.File.Copy(Shipped & "/运动员注册.mdb", Folder & "/运动员注册.mdb")
+        IO.File.Copy(Shipped & "/打印模板.xls", RunFolder & "/打印模板.xls")
+        IO.File.Copy(Shipped & "/运动员注册.mdb", RunFolder & "/运动员注册.mdb")
         ' What one start of the program begins with.
-        PubAppPath = Folder
+        PubAppPath = RunFolder
         PubACDBName = PubAppPath & "\运动员注册.MDB"
         PubLoginOK = False : PubSchoolFlag = False : PubAthGUID = "" : PubUserID = "" : PubAdmID = ""
         PubCHKName = "" : PubCHKID = "" : PubCHKPWD = "" : PubQXSCHOOL = "和平区"
@@ -84,7 +89,7 @@ Public MustInherit Class RunFolder
     ''' <summary>What the test's database holds, read apart from the program.</summary>
     Protected Function Rows(ByVal Sql As String) As DataRowCollection
         Dim Table As New DataTable
-        Using Database As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Folder & "/运动员注册.mdb;BinaryGUID=False")
+        Using Database As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & PubAppPath & "/运动员注册.mdb;BinaryGUID=False")
             Call New Mono.Data.Sqlite.SqliteDataAdapter(Sql, Database).Fill(Table)
         End Using
         Return Table.Rows
