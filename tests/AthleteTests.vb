@@ -95,4 +95,34 @@ Public Class AthleteTests
         Assert.Equal(1, Rows("Select * from 运动员其它信息").Count)
         Assert.Equal(1, Window.DGV注册信息.Rows.Count)
     End Sub
+    <Fact>
+    Public Sub 添加和删除照片与身份证扫描件()
+        Dim Window As MainForm = OpenMainForm()
+        Window.BT新建.PerformClick()
+        Assert.Equal(New Size(102, 126), Window.PICPhoto.Image.Size)
+        Assert.Equal(New Size(160, 101), Window.PIC身份证.Image.Size)
+        Enter(Window, "2026001", "120101900101123", "张三")
+        Dim Chosen As String = Folder & "/选中的.JPG"
+        Using Picture As New Bitmap(30, 40)
+            Picture.Save(Chosen, Imaging.ImageFormat.Jpeg)
+        End Using
+        Window.OpenFileDialog1.InitialDirectory = Folder
+        Using Boxes As New Dialogs(Chosen)
+            Raise(Window, "PICPhoto_DoubleClick", Window.PICPhoto, EventArgs.Empty)
+            Raise(Window, "PIC身份证_DoubleClick", Window.PIC身份证, EventArgs.Empty)
+            Assert.Empty(Boxes.Texts)
+        End Using
+        Dim Photo As String = Folder & "/Picture/Photo/01/0101/120101199001011239.JPG"
+        Dim Scan As String = Folder & "/Picture/Scan/01/0101/ID120101199001011239.JPG"
+        Assert.True(IO.File.Exists(Photo) And IO.File.Exists(Scan))
+        Assert.Equal(New Size(30, 40), Window.PICPhoto.Image.Size)
+        Assert.Equal(New Size(30, 40), Window.PIC身份证.Image.Size)
+        Using Boxes As New Dialogs
+            Raise(Window, "PicDelPhoto_Click", Window.PicDelPhoto, EventArgs.Empty)
+            Raise(Window, "PicDelIDImage_Click", Window.PicDelIDImage, EventArgs.Empty)
+        End Using
+        Assert.False(IO.File.Exists(Photo) Or IO.File.Exists(Scan))
+        Assert.Equal(New Size(102, 126), Window.PICPhoto.Image.Size)
+        Assert.Equal(New Size(160, 101), Window.PIC身份证.Image.Size)
+    End Sub
 End Class

@@ -63,6 +63,7 @@ Public Class DataTests
         Window.Txt联系电话.Text = "13800000000"
         Window.BTSaveAthReg.PerformClick()
         Dim Exported As String = Folder & "/导出.MDB"
+        Window.SaveFileDialog1.InitialDirectory = Folder
         Using Boxes As New Dialogs(Exported, "OK")
             Window.批量导出ToolStripMenuItem.PerformClick()
             Assert.Equal("文件导出成功！", Boxes.Texts.Single)
@@ -77,6 +78,7 @@ Public Class DataTests
             ' 批量导入 shows the import window, then refreshes the list.
             Dim Import As New AthInputFile
             Import.Show()
+            Import.OpenFileDialog1.InitialDirectory = Folder
             Using Boxes As New Dialogs(Exported)
                 Import.BT浏览.PerformClick()
             End Using

@@ -114,6 +114,9 @@ Public Class Dialogs
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly Answers As New Queue(Of String)
     Private WithEvents Clock As New Timer With {.Interval = 20, .Enabled = True}
+    ' A file dialog is answered after it has listed its folder: Mono's dialog makes thumbnails of
+    ' pictures on a thread of its own, and closing it before that is done never returns.
+    Private Ticks As Integer
 
     Public Sub New(ByVal ParamArray Answers() As String)
         For Each Answer As String In If(Answers.Length = 0, {"OK"}, Answers)
@@ -123,14 +126,20 @@ Public Class Dialogs
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
         For Each Shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.Modal).ToList
+            Dim IsMessage As Boolean = Shown.GetType.Name = "MessageBoxForm"
+            If Not IsMessage And Ticks < 25 Then
+                Ticks += 1
+                Continue For
+            End If
+            Ticks = 0
             Dim Answer As String = If(Answers.Count > 1, Answers.Dequeue, Answers.Peek)
             Dim Buttons As IEnumerable(Of Button) = Shown.Controls.OfType(Of Button)()
-            If Shown.GetType.Name = "MessageBoxForm" Then
+            If IsMessage Then
                 Texts.Add(CStr(Shown.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Shown)))
-                Buttons.First(Function(B) B.Text = Answer).PerformClick()
+                Shown.BeginInvoke(New Action(AddressOf Buttons.First(Function(B) B.Text = Answer).PerformClick))
             Else
                 Shown.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Answer
-                Buttons.First(Function(B) B.Text = "Save" Or B.Text = "Open").PerformClick()
+                Shown.BeginInvoke(New Action(AddressOf Buttons.First(Function(B) B.Text = "Save" Or B.Text = "Open").PerformClick))
             End If
         Next
     End Sub
