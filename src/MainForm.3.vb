@@ -350,10 +350,10 @@ Partial Public Class MainForm
     Private Sub Lab注册证号_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lab注册证号.DoubleClick
         Txt注册证号.Visible = True
         Lab注册证号.Visible = False
-        ' The last five characters are compared with the pending tag. When it matches, the last 9
-        ' characters are removed before editing.
+        ' The last five characters are compared with the pending tag. When it matches, the tag is
+        ' removed before editing.
         If Mid(Lab注册证号.Text.Trim, Lab注册证号.Text.Trim.Length - 4, 5) = "【待审核】" Then
-            Txt注册证号.Text = Mid(Lab注册证号.Text.Trim, 1, Lab注册证号.Text.Trim.Length - 9)
+            Txt注册证号.Text = Mid(Lab注册证号.Text.Trim, 1, Lab注册证号.Text.Trim.Length - 5)
         Else
             Txt注册证号.Text = Lab注册证号.Text.Trim
         End If

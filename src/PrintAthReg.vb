@@ -208,8 +208,8 @@ Public Class PrintAthReg
     ''' </summary>
     Public Sub 打印注册证(ByVal PrintLIST As ArrayList, ByVal Flag As Boolean)
         Dim subscript As Integer = 0
-        ' Counts the pictures inserted so far, so the Select Case blocks can name the shape that
-        ' was just inserted. This relies on Excel naming inserted pictures "Picture 1", "Picture
+        ' Counts the pictures inserted so far on the sheet, so the Select Case blocks can name the
+        ' shape that was just inserted. This relies on Excel naming inserted pictures "Picture 1", "Picture
         ' 2" and so on, in insertion order.
         Dim Image1Sign As Integer = 0
         Dim TeamName() As String = Nothing
@@ -226,6 +226,7 @@ Public Class PrintAthReg
 
             '选择Sheet 
             mySheet = myBook.Worksheets("注册证")
+            Image1Sign = 0
 
             ' Blanks every field cell of all four slots first, so slots left unfilled on the last
             ' sheet print empty.

@@ -36,6 +36,9 @@ Public Class AthleteTests
         Assert.Equal("2026001", Window.Txt学号.Text)
         Assert.Equal("120101199001011239", Window.Txt身份证号.Text)
         Assert.Equal("【待审核】", Window.LabAthInfo.Text)
+        ' A double-click on the pending number opens it for editing without the tag.
+        Raise(Window, "Lab注册证号_DoubleClick", Window.Lab注册证号, EventArgs.Empty)
+        Assert.Equal("TJ-小学-01-" & Year(Now) & "-XXXX", Window.Txt注册证号.Text)
     End Sub
 
     <Fact>

@@ -70,7 +70,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub 注册证每张四人并带身份证扫描件()
-        Dim IDs As String() = Approved(5)
+        Dim IDs As String() = Approved(6)
         Dim Scan As String = PubAppPath & "/Picture/Scan/01/0101/ID" & IDs(4) & ".JPG"
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Scan))
         Using Picture As New Bitmap(40, 25)
@@ -94,7 +94,7 @@ Public Class PrintTests
 
         For Each Radio As RadioButton In {Window.RadioNoPrint, Window.Radio注册项目, Window.Radio选手类型, Window.RadioAllData}
             Radio.Checked = True
-            Assert.Equal(5, Window.ChlPringList.Items.Count)
+            Assert.Equal(6, Window.ChlPringList.Items.Count)
         Next
         Assert.Equal("TJ-小学-01-2026-0001 , 运动员1 , 120101201001010001", Window.ChlPringList.Items(0))
         Using Boxes As New Dialogs
@@ -113,5 +113,9 @@ Public Class PrintTests
         Assert.Contains("R3C2: 田径", Sheets(1))
         Assert.Contains("Picture 1: " & Scan & " top=0 left=0 height=148 width=234", Sheets(1))
         Assert.DoesNotContain("Picture 2", Sheets(1))
+        ' A sixth card goes to the second place of the second sheet.
+        Window.ChlPringList.SetItemChecked(5, True)
+        Sheets = Pages(Window.BT预览, "打印预览")
+        Assert.Contains(" top=0 left=301 height=148 width=234", Sheets(1).Split({"Picture 2: "}, StringSplitOptions.None)(1))
     End Sub
 End Class
