@@ -209,8 +209,8 @@ Public Class PrintAthReg
     Public Sub 打印注册证(ByVal PrintLIST As ArrayList, ByVal Flag As Boolean)
         Dim subscript As Integer = 0
         ' Counts the pictures inserted so far on the sheet, so the Select Case blocks can name the
-        ' shape that was just inserted. This relies on Excel naming inserted pictures "Picture 1", "Picture
-        ' 2" and so on, in insertion order.
+        ' shape that was just inserted. This relies on Excel naming inserted pictures "Picture 1",
+        ' "Picture 2" and so on, in insertion order.
         Dim Image1Sign As Integer = 0
         Dim TeamName() As String = Nothing
         ' Each pass uses up to four records. subscript is advanced by hand after cards one to
