@@ -68,6 +68,7 @@ Public Class ChangePWD
     Private Sub BT保存密码_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT保存密码.Click
         ' The trimmed text is saved, the same form both checks compared.
         conn.ChangeUserPWD(TxtNewPWDOne.Text.Trim)
+        PubPassWord = TxtNewPWDOne.Text.Trim
         MsgBox("密码修改成功！", vbInformation)
         Me.Close()
     End Sub

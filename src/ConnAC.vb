@@ -1803,5 +1803,25 @@ Public Class ConnAC
         Return AthArray
     End Function
 
+    Public Sub Write制证信息(ByVal List As CheckedListBox)
+        If CONN.State = ConnectionState.Closed Then CONN.Open()
+        Dim I As Integer
+        For I = 0 To List.Items.Count - 1
+            If List.GetItemCheckState(I) = CheckState.Checked Then
+                Dim TempArr() As String = List.Items(I).ToString.Split(","c)
+                Dim CMD As OleDbCommand = New OleDbCommand
+                CMD.Connection = CONN
+                CMD.CommandText = "Update 注册信息 SET 制证人ID=?, 制证日期=? where 审核结果 and 注册证号=? and 姓名=? and 身份证号=?"
+                CMD.Parameters.AddWithValue("?", PubCHKID)
+                CMD.Parameters.AddWithValue("?", Today)
+                CMD.Parameters.AddWithValue("?", TempArr(0).Trim)
+                CMD.Parameters.AddWithValue("?", TempArr(1).Trim)
+                CMD.Parameters.AddWithValue("?", TempArr(2).Trim)
+                CMD.ExecuteNonQuery()
+            End If
+        Next
+        CONN.Close()
+    End Sub
+
 
 End Class

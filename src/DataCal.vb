@@ -49,6 +49,8 @@ Public Class DataCal
             ChbQuXian.Checked = True
             ChbAthType.Checked = True
             Cob学校.Enabled = True
+            conn.GetSchoolList(Cob学校, Cob区县.SelectedItem.ToString, Cob选手类型.SelectedItem.ToString)
+            Cob学校.SelectedIndex = 0
         Else
             Cob学校.Enabled = False
         End If

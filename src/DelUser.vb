@@ -56,12 +56,12 @@ Public Class DelUser
         If TxtDelUserPWD.Text.Trim = conn.GetUserPWD(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim) Then
             If MsgBox("您确实要删除该用户吗？删除后将无法恢复，该用户登录的运动员信息将自动转换到超级管理员名下。", MsgBoxStyle.Information + MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 conn.ChangeUserID(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim)
+                conn.DelUser(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim)
                 If LvwUserList.SelectedItems(0).SubItems(2).Text.Trim = PubUserID Then
                     MsgBox("当前用户已经删除，程序将自动关闭，请重新启动程序！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
 
                     End
                 End If
-                conn.DelUser(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim)
 
                 ShowUserList()
                 LabDelUser.Text = ""

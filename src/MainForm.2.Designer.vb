@@ -228,7 +228,6 @@ Partial Class MainForm
         '
         'STBTimer
         '
-        Me.STBTimer.AutoSize = False
         Me.STBTimer.Name = "STBTimer"
         Me.STBTimer.Size = New System.Drawing.Size(128, 21)
         '
@@ -332,7 +331,6 @@ Partial Class MainForm
         Me.打印汇总ToolStripMenuItem.Name = "打印汇总ToolStripMenuItem"
         Me.打印汇总ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
         Me.打印汇总ToolStripMenuItem.Text = "打印汇总"
-        Me.打印汇总ToolStripMenuItem.Visible = False
         '
         '数据统计ToolStripMenuItem
         '
@@ -350,7 +348,6 @@ Partial Class MainForm
         '
         '打印注册证ToolStripMenuItem
         '
-        Me.打印注册证ToolStripMenuItem.Enabled = False
         Me.打印注册证ToolStripMenuItem.Image = CType(resources.GetObject("打印注册证ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.打印注册证ToolStripMenuItem.Name = "打印注册证ToolStripMenuItem"
         Me.打印注册证ToolStripMenuItem.Size = New System.Drawing.Size(159, 26)

@@ -53,7 +53,7 @@ Partial Public Class MainForm
         Pub身份证号 = "" : Pub姓名 = "" : Pub学号 = "" : Pub联系电话 = "" : Pub电子邮箱 = "" : Pub最好成绩 = ""
         Txt身份证号.Text = Pub身份证号 : Txt姓名.Text = Pub姓名 : Txt学号.Text = Pub学号
         Txt联系电话.Text = Pub联系电话 : Txt电子邮箱.Text = Pub电子邮箱 : Txt最好成绩.Text = Pub最好成绩
-        LabAthInfo.Text = "" : Lab注册证号.Text = ""
+        LabAthInfo.Text = "" : Lab注册证号.Text = "" : Txt注册证号.Text = "" : PubSFZCheckResult = False
         ' Image.FromFile throws if these files are missing from the image folder under the
         ' application path.
         PICPhoto.Image = Image.FromFile(RealPath(PubAppPath & "\" & "image" & "\" & "nophoto.png"))
@@ -74,6 +74,7 @@ Partial Public Class MainForm
         DateTimePicker入学日期.Value = Pub入学日期
         ' Unaudited records always show pending, whatever the audit result holds.
         Lab注册证号.Text = IIf(Pub审核状态 = True, Pub注册证号, Pub注册证号 & "【待审核】")
+        Txt注册证号.Text = Pub注册证号
         LabAthInfo.Text = IIf(Pub审核状态 = True, IIf(Pub审核结果 = True, "【审核通过】", "【未通过】"), "【待审核】")
 
         Txt身高.Text = Pub身高

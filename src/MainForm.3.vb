@@ -220,6 +220,7 @@ Partial Public Class MainForm
             Dim FileNameReturn As String
             FileNameReturn = ""
             OpenFileDialog1.Filter = "照片文件(*.JPG)|*.JPG"
+            OpenFileDialog1.FileName = ""
             OpenFileDialog1.ShowDialog()
             FileNameReturn = OpenFileDialog1.FileName
             ' An empty file name means no file was chosen.
@@ -251,6 +252,7 @@ Partial Public Class MainForm
             Dim FileNameReturn As String
             FileNameReturn = ""
             OpenFileDialog1.Filter = "图片文件(*.JPG)|*.JPG"
+            OpenFileDialog1.FileName = ""
             OpenFileDialog1.ShowDialog()
             FileNameReturn = OpenFileDialog1.FileName
             If FileNameReturn.Trim <> "" Then
@@ -413,6 +415,7 @@ Partial Public Class MainForm
 
     Private Sub 批量导出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 批量导出ToolStripMenuItem.Click
         SaveFileDialog1.Filter = "ACCESS文件|*.MDB"
+        SaveFileDialog1.FileName = ""
         SaveFileDialog1.ShowDialog()
         SaveFileDialog1.AddExtension = True
         Dim FileNameReturn As String = SaveFileDialog1.FileName

@@ -183,6 +183,7 @@ Public Class PrintAthReg
             Dim PrintList As ArrayList
             PrintList = conn.GetPrintAthReg(ChlPringList)
             打印注册证(PrintList, True)
+            conn.Write制证信息(ChlPringList)
         End If
     End Sub
 

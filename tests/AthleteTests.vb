@@ -3,6 +3,23 @@ Imports System.ComponentModel
 Public Class AthleteTests
     Inherits RunFolder
 
+    ''' <summary>
+    ''' Double-clicks the photo and the ID-scan box, their file dialogs answered with a picture of 30
+    ''' by 40 made in the run folder, or cancelled; the texts of the message boxes.
+    ''' </summary>
+    Private Function ChoosePictures(ByVal Window As MainForm, Optional ByVal Cancel As Boolean = False) As List(Of String)
+        Dim Chosen As String = Folder & "/选中的.JPG"
+        Using Picture As New Bitmap(30, 40)
+            Picture.Save(Chosen, Imaging.ImageFormat.Jpeg)
+        End Using
+        Window.OpenFileDialog1.InitialDirectory = Folder
+        Using Boxes As New Dialogs(If(Cancel, "Cancel", Chosen))
+            Raise(Window, "PICPhoto_DoubleClick", Window.PICPhoto, EventArgs.Empty)
+            Raise(Window, "PIC身份证_DoubleClick", Window.PIC身份证, EventArgs.Empty)
+            Return Boxes.Texts
+        End Using
+    End Function
+
     <Fact>
     Public Sub 保存两名运动员并覆盖其中一名()
         Dim Window As MainForm = TwoAthletes()
@@ -39,6 +56,63 @@ Public Class AthleteTests
         ' A double-click on the pending number opens it for editing without the tag.
         Raise(Window, "Lab注册证号_DoubleClick", Window.Lab注册证号, EventArgs.Empty)
         Assert.Equal("TJ-小学-01-" & Year(Now) & "-XXXX", Window.Txt注册证号.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 新建的运动员不带上一名的注册证号且通过审核的再保存保留其号()
+        Dim Window As MainForm = TwoAthletes()
+        Show(Window, "张三")
+        Raise(Window, "Lab注册证号_DoubleClick", Window.Lab注册证号, EventArgs.Empty)
+        Window.Txt注册证号.Text = "TJ-小学-01-" & Year(Now) & "-0042"
+        Raise(Window, "Txt注册证号_Validated", Window.Txt注册证号, EventArgs.Empty)
+        Window.BT新建.PerformClick()
+        Enter(Window, "2026003", "120102200505150015", "孙强")
+        Window.BTSaveAthReg.PerformClick()
+        Assert.Equal("TJ-小学-01-" & Year(Now) & "-XXXX", Rows("Select 注册证号 from 注册信息 where 姓名='孙强'")(0)(0))
+
+        Show(Window, "李四")
+        PubNewID = "TJ-小学-01-" & Year(Now) & "-0001" : PubEndDate = Now.AddYears(1)
+        conn.WriteOkPass(PubAthGUID)
+        Show(Window, "李四")
+        Using Boxes As New Dialogs("Yes")
+            Window.BTSaveAthReg.PerformClick()
+        End Using
+        Assert.Equal(PubNewID, Rows("Select 注册证号 from 注册信息 where 姓名='李四'")(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub 新建后没有身份证号不能添加照片和扫描件()
+        Dim Window As MainForm = OpenMainForm()
+        Enter(Window, "2026001", "120101900101123", "张三")
+        Window.BT新建.PerformClick()
+        Assert.Equal({"请先输入身份证号后再添加照片！", "请先输入身份证号后再添加照片！"}, ChoosePictures(Window, True))
+    End Sub
+
+    <Fact>
+    Public Sub 取消文件对话框不动任何文件()
+        Dim Window As MainForm = OpenMainForm()
+        Enter(Window, "2026001", "120101900101123", "张三")
+        ChoosePictures(Window)
+        Window.BT新建.PerformClick()
+        Enter(Window, "2026002", "11010519491231002X", "李四")
+        ChoosePictures(Window, True)
+        Assert.Empty(IO.Directory.GetFiles(Folder & "/Picture", "*11010519491231002X*", IO.SearchOption.AllDirectories))
+
+        Window.SaveFileDialog1.InitialDirectory = Folder
+        Using Boxes As New Dialogs(Folder & "/导出.MDB", "OK")
+            Window.批量导出ToolStripMenuItem.PerformClick()
+        End Using
+        Using Boxes As New Dialogs("Cancel")
+            Window.批量导出ToolStripMenuItem.PerformClick()
+            Assert.Empty(Boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 状态栏时钟显示完整的时间()
+        Dim Window As MainForm = OpenMainForm()
+        Raise(Window, "TimerCLOCK_Tick", Window.TimerCLOCK, EventArgs.Empty)
+        Assert.InRange(TextRenderer.MeasureText(Window.STBTimer.Text, Window.STBTimer.Font).Width, 1, Window.STBTimer.Width)
     End Sub
 
     <Fact>
@@ -105,16 +179,7 @@ Public Class AthleteTests
         Assert.Equal(New Size(102, 126), Window.PICPhoto.Image.Size)
         Assert.Equal(New Size(160, 101), Window.PIC身份证.Image.Size)
         Enter(Window, "2026001", "120101900101123", "张三")
-        Dim Chosen As String = Folder & "/选中的.JPG"
-        Using Picture As New Bitmap(30, 40)
-            Picture.Save(Chosen, Imaging.ImageFormat.Jpeg)
-        End Using
-        Window.OpenFileDialog1.InitialDirectory = Folder
-        Using Boxes As New Dialogs(Chosen)
-            Raise(Window, "PICPhoto_DoubleClick", Window.PICPhoto, EventArgs.Empty)
-            Raise(Window, "PIC身份证_DoubleClick", Window.PIC身份证, EventArgs.Empty)
-            Assert.Empty(Boxes.Texts)
-        End Using
+        Assert.Empty(ChoosePictures(Window))
         Dim Photo As String = Folder & "/Picture/Photo/01/0101/120101199001011239.JPG"
         Dim Scan As String = Folder & "/Picture/Scan/01/0101/ID120101199001011239.JPG"
         Assert.True(IO.File.Exists(Photo) And IO.File.Exists(Scan))

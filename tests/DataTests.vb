@@ -31,6 +31,21 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub 按学校统计列出所选区县和类型的学校()
+        Dim Window As MainForm = OpenMainForm()
+        Window.Cob区县.SelectedIndex = 2
+        Enter(Window, "2026001", "120101900101123", "张三")
+        Window.BTSaveAthReg.PerformClick()
+        OpenFromMenu(Of DataCal)(Window.数据统计ToolStripMenuItem,
+                                 Sub(Stats)
+                                     Stats.Cob区县.SelectedIndex = 2
+                                     Stats.ChbSchool.Checked = True
+                                     Assert.Equal({"0301-实验小学"}, Stats.Cob学校.Items.Cast(Of String))
+                                     Assert.Contains("总记录数：1人", Stats.LabTJResult.Text)
+                                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 清空所有数据要管理员密码()
         Dim Window As MainForm = TwoAthletes()
         Dim Base As New BaseDataSet

@@ -69,6 +69,37 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub 打印汇总菜单打开报表打印()
+        Dim Window As MainForm = OpenMainForm()
+        Assert.True(Window.打印汇总ToolStripMenuItem.Visible)
+        OpenFromMenu(Of Print)(Window.报表打印ToolStripMenuItem, Sub(Report) Assert.Equal("01-田径", Report.Cob注册项目.SelectedItem))
+    End Sub
+
+    <Fact>
+    Public Sub 打印的注册证记下制证人和日期而预览不记()
+        Approved(3)
+        Dim Window As MainForm = OpenMainForm()
+        ' The card maker confirmed earlier in this run, as the review or 打印注册证 confirms one.
+        conn.GetCHKPWD("操作员")
+        OpenFromMenu(Of PrintAthReg)(Window.打印注册证ToolStripMenuItem,
+                                     Sub(Cards)
+                                         Cards.RadioNoPrint.Checked = True
+                                         Cards.ChlPringList.SetItemChecked(0, True)
+                                         Cards.ChlPringList.SetItemChecked(1, True)
+                                         Assert.Single(Pages(Cards.BT打印, "打印"))
+                                         Cards.RadioOverPrint.Checked = True
+                                         Assert.Equal(2, Cards.ChlPringList.Items.Count)
+                                         Cards.RadioNoPrint.Checked = True
+                                         Assert.Equal(1, Cards.ChlPringList.Items.Count)
+                                         Cards.ChlPringList.SetItemChecked(0, True)
+                                         Assert.Single(Pages(Cards.BT预览, "打印预览"))
+                                     End Sub)
+        Dim Printed As DataRowCollection = Rows("Select 姓名, 制证人ID, 制证日期 from 注册信息 where 制证人ID is not null order by 姓名")
+        Assert.Equal({"运动员1", "运动员2"}, Printed.Cast(Of DataRow).Select(Function(R) R(0)))
+        Assert.All(Printed.Cast(Of DataRow), Sub(R) Assert.Equal({PubCHKID, Today}, {R(1), CDate(R(2))}))
+    End Sub
+
+    <Fact>
     Public Sub 注册证每张四人并带身份证扫描件()
         Dim IDs As String() = Approved(6)
         Dim Scan As String = PubAppPath & "/Picture/Scan/01/0101/ID" & IDs(4) & ".JPG"

@@ -11,7 +11,8 @@ Imports System.Reflection
 Public MustInherit Class RunFolder
     Implements IDisposable
 
-    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "运动员注册-" & Guid.NewGuid.ToString("N"))
+    ' A test that runs part of itself in a process of its own names the run folder there.
+    Protected ReadOnly Folder As String = If(Environment.GetEnvironmentVariable("RUN_FOLDER"), IO.Path.Combine(IO.Path.GetTempPath(), "运动员注册-" & Guid.NewGuid.ToString("N")))
 
     Protected Sub New()
         Start(Folder)
@@ -31,7 +32,7 @@ Public MustInherit Class RunFolder
         PubACDBName = PubAppPath & "\运动员注册.MDB"
         PubLoginOK = False : PubSchoolFlag = False : PubAthGUID = "" : PubUserID = "" : PubAdmID = ""
         PubCHKName = "" : PubCHKID = "" : PubCHKPWD = "" : PubQXSCHOOL = "和平区"
-        Pub身份证号 = "" : Pub注册证号 = "" : Pub审核状态 = False : Pub审核结果 = False
+        Pub身份证号 = "" : Pub注册证号 = "" : Pub审核状态 = False : Pub审核结果 = False : Pub区县代码 = "01" : Pub学校代码 = ""
         conn = New ConnAC(PubACDBName, PubACPassWord)
     End Sub
 
@@ -52,6 +53,33 @@ Public MustInherit Class RunFolder
         Window.Show()
         Return Window
     End Function
+
+    ''' <summary>
+    ''' Clicks a menu item of the main window that shows a window modally, runs Check on that window
+    ''' while it is shown, then closes it.
+    ''' </summary>
+    Protected Shared Sub OpenFromMenu(Of T As Form)(ByVal Item As ToolStripMenuItem, ByVal Check As Action(Of T))
+        Assert.True(Item.OwnerItem.Visible And Item.Enabled, Item.Text)
+        Dim Shown As T = Nothing
+        Dim Failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Using Clock As New Timer With {.Interval = 20, .Enabled = True}
+            AddHandler Clock.Tick, Sub()
+                                       Shown = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(F) F.Modal And F.Visible)
+                                       If Shown Is Nothing Then Return
+                                       Clock.Enabled = False
+                                       Try
+                                           Check(Shown)
+                                       Catch Ex As Exception
+                                           Failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Ex)
+                                       End Try
+                                       Shown.Close()
+                                   End Sub
+            Item.PerformClick()
+        End Using
+        Assert.NotNull(Shown)
+        Shown.Dispose()
+        If Failure IsNot Nothing Then Failure.Throw()
+    End Sub
 
     ''' <summary>Types an athlete into the main window; leaving the ID box validates it.</summary>
     Protected Shared Sub Enter(ByVal Window As MainForm, ByVal 学号 As String, ByVal 身份证号 As String, ByVal 姓名 As String)
@@ -106,7 +134,8 @@ End Class
 ''' <summary>
 ''' Answers the dialogs shown while it is in use, the first with the first answer given and so on,
 ''' the last answer for all the rest, and keeps the texts of the message boxes. A message box is
-''' answered with the text of a button, a file dialog with the name of a file.
+''' answered with the text of a button (one with a single button by that button), a file dialog with
+''' the name of a file or with Cancel.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
@@ -136,10 +165,10 @@ Public Class Dialogs
             Dim Buttons As IEnumerable(Of Button) = Shown.Controls.OfType(Of Button)()
             If IsMessage Then
                 Texts.Add(CStr(Shown.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Shown)))
-                Shown.BeginInvoke(New Action(AddressOf Buttons.First(Function(B) B.Text = Answer).PerformClick))
+                Shown.BeginInvoke(New Action(AddressOf Buttons.First(Function(B) B.Text = Answer Or Buttons.Count = 1).PerformClick))
             Else
                 Shown.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Answer
-                Shown.BeginInvoke(New Action(AddressOf Buttons.First(Function(B) B.Text = "Save" Or B.Text = "Open").PerformClick))
+                Shown.BeginInvoke(New Action(AddressOf If(Buttons.FirstOrDefault(Function(B) B.Text = Answer), Buttons.First(Function(B) B.Text = "Save" Or B.Text = "Open")).PerformClick))
             End If
         Next
     End Sub

@@ -76,29 +76,70 @@ Public Class UserTests
         Assert.False(Window.BT找回密码.Enabled)
     End Sub
 
+    ''' <summary>Types the three passwords; True when the save button is enabled at the timer's next tick.</summary>
+    Private Shared Function CanSave(ByVal Window As ChangePWD, ByVal Old As String, ByVal NewOne As String, ByVal NewTwo As String) As Boolean
+        Window.TxtOldPWD.Text = Old
+        Window.TxtNewPWDOne.Text = NewOne
+        Window.TxtNewPWDTwo.Text = NewTwo
+        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
+        Return Window.BT保存密码.Enabled
+    End Function
+
     <Fact>
     Public Sub 修改密码()
         LogIn("操作员", "123456")
         Dim Window As New ChangePWD
         Window.Show()
-        Window.TxtOldPWD.Text = "12345"
+        Assert.False(CanSave(Window, "12345", "abc", "abc"))
         Assert.True(Window.PicOLDPWD.Visible)
-        Window.TxtNewPWDOne.Text = "abc"
-        Window.TxtNewPWDTwo.Text = "abc"
-        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
-        Assert.False(Window.BT保存密码.Enabled)
-        Window.TxtOldPWD.Text = "123456"
-        Window.TxtNewPWDTwo.Text = "abd"
-        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
-        Assert.False(Window.BT保存密码.Enabled)
-        Window.TxtNewPWDTwo.Text = "abc"
-        Raise(Window, "Timer修改_Tick", Window.Timer修改, EventArgs.Empty)
-        Assert.True(Window.BT保存密码.Enabled)
+        Assert.False(CanSave(Window, "123456", "abc", "abd"))
+        Assert.True(CanSave(Window, "123456", "abc", "abc"))
         Using Boxes As New Dialogs
             Window.BT保存密码.PerformClick()
             Assert.Equal("密码修改成功！", Boxes.Texts.Single)
         End Using
-        LogIn("操作员", "abc")
+        ' Changed again in the same run: the password just saved is the old one now.
+        Window = New ChangePWD
+        Window.Show()
+        Assert.False(CanSave(Window, "123456", "xyz", "xyz"))
+        Assert.True(CanSave(Window, "abc", "xyz", "xyz"))
+        Using Boxes As New Dialogs
+            Window.BT保存密码.PerformClick()
+        End Using
+        LogIn("操作员", "xyz")
+    End Sub
+
+    <Fact>
+    Public Sub 删除当前用户后程序结束且该用户已不在()
+        If Environment.GetEnvironmentVariable("RUN_FOLDER") IsNot Nothing Then
+            ' In a process of its own: 钱老师 logs in and deletes himself, and the program ends.
+            conn.SaveUser("钱老师", "pw1", False, "", "", "", "", "", "")
+            LogIn("钱老师", "pw1")
+            Dim Window As New DelUser
+            Window.Show()
+            Window.LvwUserList.Items.Cast(Of ListViewItem).First(Function(I) I.SubItems(1).Text = "钱老师").Selected = True
+            Raise(Window, "LvwUserList_DoubleClick", Window.LvwUserList, EventArgs.Empty)
+            Window.TxtDelUserPWD.Text = "pw1"
+            Using Boxes As New Dialogs
+                Window.BT删除用户.PerformClick()
+            End Using
+            Return
+        End If
+        Dim Child As String = Folder & "/child"
+        Dim Run As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}/Tests.dll"" -method Tests.UserTests.删除当前用户后程序结束且该用户已不在", Environment.GetCommandLineArgs()(0), AppDomain.CurrentDomain.BaseDirectory)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Run.EnvironmentVariables("RUN_FOLDER") = Child
+        Using Ended As Process = Process.Start(Run)
+            Dim Output As String = Ended.StandardOutput.ReadToEnd()
+            Ended.WaitForExit()
+            Assert.True(Ended.ExitCode = 0 And Not Output.Contains("Total:"), Output)
+        End Using
+        ' The next start, in that run folder.
+        PubAppPath = Child
+        Assert.Empty(Rows("Select * from 用户表 where 用户名='钱老师'"))
+        conn = New ConnAC(PubAppPath & "\运动员注册.MDB", PubACPassWord)
+        Dim NextStart As New Login
+        NextStart.Show()
+        Assert.Equal({"Administrator", "操作员"}, NextStart.CobUserNameList.Items.Cast(Of String))
     End Sub
 
     <Fact>
