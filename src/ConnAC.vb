@@ -149,6 +149,8 @@ Public Class ConnAC
 
         Do While ReadRecord.Read()
             CheckUserName = True
+            ReadRecord.Close()
+            CONN.Close()
             Exit Function
         Loop
         ReadRecord.Close()
@@ -748,6 +750,7 @@ Public Class ConnAC
                 Pub年限 = 0 & Conn_ATH.Item("申请年限")
                 Pub审核状态 = Conn_ATH.Item("审核状态")
                 Pub审核结果 = Conn_ATH.Item("审核结果")
+                Conn_ATH.Close()
                 Call GetOtherInfo(Pub运动员ID)
                 GetCurRecord = I
                 Exit Function
@@ -802,6 +805,8 @@ Public Class ConnAC
             If CheckRecord.Item("身份证号").ToString.Trim = SFZH.Trim And CheckRecord.Item("项目代码").ToString.Trim = ZCXM.Trim And CheckRecord.Item("选手类型").ToString.Trim = XSLX.Trim Then
                 PubAthGUID = CheckRecord.Item("注册ID").ToString.Trim
                 CheckCurRecord = True
+                CheckRecord.Close()
+                CONN.Close()
                 Exit Function
             End If
         Loop
@@ -1029,6 +1034,8 @@ Public Class ConnAC
             Exit Do
 
         Loop
+        Conn_USERID.Close()
+        CONN.Close()
 
     End Function
 
@@ -1198,6 +1205,8 @@ Public Class ConnAC
             单条记录 = Conn_PrintRec.Item("身份证号").ToString.Trim & "," & Conn_PrintRec.Item("姓名").ToString.Trim & "," & Conn_PrintRec.Item("性别").ToString.Trim & "," & Conn_PrintRec.Item("区县代码").ToString.Trim & "," & Conn_PrintRec.Item("项目代码").ToString.Trim & "," & Conn_PrintRec.Item("选手类型").ToString.Trim & "," & Conn_PrintRec.Item("学校代码").ToString.Trim & "," & Conn_PrintRec.Item("注册证号").ToString.Trim
             PrArray.Add(单条记录)
         Loop
+        Conn_PrintRec.Close()
+        CONN.Close()
 
         Return PrArray
     End Function

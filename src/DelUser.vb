@@ -53,6 +53,10 @@ Public Class DelUser
 
     Private Sub BT删除用户_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT删除用户.Click
         If LvwUserList.SelectedItems.Count = 0 Then Exit Sub
+        If LvwUserList.SelectedItems(0).SubItems(1).Text.Trim = "Administrator" Then
+            MsgBox("超级管理员Administrator不能删除！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
         If TxtDelUserPWD.Text.Trim = conn.GetUserPWD(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim) Then
             If MsgBox("您确实要删除该用户吗？删除后将无法恢复，该用户登录的运动员信息将自动转换到超级管理员名下。", MsgBoxStyle.Information + MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 conn.ChangeUserID(LvwUserList.SelectedItems(0).SubItems(2).Text.Trim)

@@ -160,7 +160,7 @@ Module Main
                 Case 2
                     ' The year is read as 19xx. For example 80 gives 1980, which divides by 4, so
                     ' February allows 29 days.
-                    If Val("19" & Mid(SFZHID.Trim, 7, 2)) Mod 4 = 0 Or Val("19" & Mid(SFZHID.Trim, 7, 2)) Mod 400 = 0 Then
+                    If (Val("19" & Mid(SFZHID.Trim, 7, 2)) Mod 4 = 0 And Val("19" & Mid(SFZHID.Trim, 7, 2)) Mod 100 <> 0) Or Val("19" & Mid(SFZHID.Trim, 7, 2)) Mod 400 = 0 Then
                         If Val(Mid(SFZHID.Trim, 11, 2)) < 1 Or Val(Mid(SFZHID.Trim, 11, 2)) > 29 Then
                             strResult = "日期输入有误，请检查！"
                             Return strResult

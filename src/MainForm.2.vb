@@ -143,7 +143,7 @@ Partial Public Class MainForm
         End If
 
         ' A number still ending in the "XXXX" placeholder is labelled as temporary.
-        If Mid(Pub注册证号.Trim, Pub注册证号.Trim.Length - 3) = "XXXX" Then
+        If Pub注册证号.Trim.EndsWith("XXXX") Then
             Lab注册证号.Text = Pub注册证号.Trim & "【临时】"
         Else
             Lab注册证号.Text = Pub注册证号.Trim

@@ -65,7 +65,7 @@ Partial Public Class MainForm
                         Case 2
                             ' The year is always taken as 19xx, e.g. "88" gives 1988, which
                             ' divides by 4, so February may have up to 29 days.
-                            If Val("19" & Mid(SfzTxt.Text.Trim, 7, 2)) Mod 4 = 0 Or Val("19" & Mid(SfzTxt.Text.Trim, 7, 2)) Mod 400 = 0 Then
+                            If (Val("19" & Mid(SfzTxt.Text.Trim, 7, 2)) Mod 4 = 0 And Val("19" & Mid(SfzTxt.Text.Trim, 7, 2)) Mod 100 <> 0) Or Val("19" & Mid(SfzTxt.Text.Trim, 7, 2)) Mod 400 = 0 Then
                                 '闰年
                                 If (Val(Mid(SfzTxt.Text.Trim, 11, 2)) < 1) Or (Val(Mid(SfzTxt.Text.Trim, 11, 2)) > 29) Then
                                     errp.SetError(sender, "日期输入有误，请检查！")

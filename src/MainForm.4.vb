@@ -6,7 +6,7 @@ Partial Public Class MainForm
         Cob审核人列表.Visible = True
 
         conn.GetUserList(Cob审核人列表)
-        Cob审核人列表.SelectedIndex = 1 '用户列表默认选项为1，不显示【Administrator】
+        Cob审核人列表.SelectedIndex = Math.Min(1, Cob审核人列表.Items.Count - 1) '用户列表默认选项为1，不显示【Administrator】；只有它一个用户时选它
 
         Txt审核人密码.Visible = True
 

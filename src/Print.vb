@@ -163,9 +163,9 @@ Public Class Print
         ''申请时间
         If Chb申请时间.Checked Then
             If sqlstr = "" Then
-                sqlstr = "申请日期>=#" & Format(DTPBegin.Value, "yyyy-MM-dd   HH:mm:ss") & "#" & " and 申请日期<=#" & Format(DTPEnd.Value, "yyyy-MM-dd   HH:mm:ss") & "#"
+                sqlstr = "申请日期>=#" & Format(DTPBegin.Value.Date, "yyyy-MM-dd   HH:mm:ss") & "#" & " and 申请日期<#" & Format(DTPEnd.Value.Date.AddDays(1), "yyyy-MM-dd   HH:mm:ss") & "#"
             Else
-                sqlstr = sqlstr & " and  申请日期>=#" & Format(DTPBegin.Value, "yyyy-MM-dd HH:mm:ss") & "#" & " and 申请日期<=#" & Format(DTPEnd.Value, "yyyy-MM-dd HH:mm:ss") & "#"
+                sqlstr = sqlstr & " and  申请日期>=#" & Format(DTPBegin.Value.Date, "yyyy-MM-dd HH:mm:ss") & "#" & " and 申请日期<#" & Format(DTPEnd.Value.Date.AddDays(1), "yyyy-MM-dd HH:mm:ss") & "#"
             End If
         End If
         Return sqlstr

@@ -16,9 +16,9 @@ Public Class PrintAthReg
                 Cob用户列表.Visible = True
                 ' The list must be filled before SelectedIndex is set.
                 conn.GetUserList(Cob用户列表)
-                ' Starts on the second entry, so the list needs at least two users. Setting the
-                ' index raises SelectedIndexChanged, which loads that user's password.
-                Cob用户列表.SelectedIndex = 1
+                ' Starts on the second entry, or on Administrator where it is the only user. Setting
+                ' the index raises SelectedIndexChanged, which loads that user's password.
+                Cob用户列表.SelectedIndex = Math.Min(1, Cob用户列表.Items.Count - 1)
                 Txt密码.Visible = True
                 ActInfomation(ActCHKInfo)
                 Txt密码.Focus()
@@ -121,7 +121,7 @@ Public Class PrintAthReg
     Private Sub BT制证人_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT制证人.Click
         Cob用户列表.Visible = True
         conn.GetUserList(Cob用户列表)
-        Cob用户列表.SelectedIndex = 1
+        Cob用户列表.SelectedIndex = Math.Min(1, Cob用户列表.Items.Count - 1)
         Txt密码.Visible = True
         ' Changing the card maker disables printing until the new password is confirmed. Closing
         ' in this state clears PubCHKName.
@@ -337,6 +337,9 @@ Public Class PrintAthReg
                     mySheet.PrintPreview()
                     myExcel.Visible = False
                 End If
+                myExcel.DisplayAlerts = False
+                myBook.Close()
+                myExcel.Quit()
                 Exit Sub
             End If
 
@@ -419,6 +422,9 @@ Public Class PrintAthReg
                     mySheet.PrintPreview()
                     myExcel.Visible = False
                 End If
+                myExcel.DisplayAlerts = False
+                myBook.Close()
+                myExcel.Quit()
                 Exit Sub
             End If
 
@@ -513,6 +519,9 @@ Public Class PrintAthReg
                     mySheet.PrintPreview()
                     myExcel.Visible = False
                 End If
+                myExcel.DisplayAlerts = False
+                myBook.Close()
+                myExcel.Quit()
                 Exit Sub
             End If
 

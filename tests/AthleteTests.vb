@@ -24,6 +24,7 @@ Public Class AthleteTests
     Public Sub 保存两名运动员并覆盖其中一名()
         Dim Window As MainForm = TwoAthletes()
         Assert.Equal("新记录保存成功！", Window.STBOptionInfo.Text)
+        OthersCanSave()
         Dim Saved As DataRowCollection = Rows("Select * from 注册信息 order by 学号")
         Assert.Equal(2, Saved.Count)
         ' The 15-digit number was made into 18 digits, and the sex follows from it.
@@ -35,6 +36,11 @@ Public Class AthleteTests
 
         Enter(Window, "2026001", "120101199001011239", "张三丰")
         Window.Txt身高.Text = "175.5"
+        Using Boxes As New Dialogs("No")
+            Window.BTSaveAthReg.PerformClick()
+        End Using
+        Assert.Equal("本记录信息还没有保存！", Window.STBOptionInfo.Text)
+        OthersCanSave()
         Using Boxes As New Dialogs("Yes")
             Window.BTSaveAthReg.PerformClick()
             Assert.Contains("要覆盖吗", Boxes.Texts.Single)
@@ -78,6 +84,15 @@ Public Class AthleteTests
             Window.BTSaveAthReg.PerformClick()
         End Using
         Assert.Equal(PubNewID, Rows("Select 注册证号 from 注册信息 where 姓名='李四'")(0)(0))
+
+        ' A typed number of under four characters, kept with Cancel.
+        Window.BT新建.PerformClick()
+        Enter(Window, "2026004", "120102200601010012", "周七")
+        Window.Txt注册证号.Text = "A1"
+        Using Boxes As New Dialogs("Cancel")
+            Window.BTSaveAthReg.PerformClick()
+        End Using
+        Assert.Equal("A1", Rows("Select 注册证号 from 注册信息 where 姓名='周七'")(0)(0))
     End Sub
 
     <Fact>
@@ -160,6 +175,17 @@ Public Class AthleteTests
         Assert.True(Failed("审核状态"))
         Assert.False(Failed("审核结果"))
         Assert.Equal("【未通过】", Window.LabAthInfo.Text)
+
+        ' With Administrator the only user, it is chosen and refused as reviewer and as card maker.
+        conn.DelUser(Rows("Select 用户ID from 用户表 where 用户名='操作员'")(0)(0).ToString)
+        Window.BT审核.PerformClick()
+        Dim Cards As New PrintAthReg
+        Cards.Show()
+        Using Boxes As New Dialogs
+            Window.BT审核人.PerformClick()
+            Cards.BT制证人.PerformClick()
+            Assert.Equal(2, Boxes.Texts.Where(Function(T) T.Contains("不能做为审核人员或制证人员")).Count)
+        End Using
     End Sub
 
     <Fact>

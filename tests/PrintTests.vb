@@ -53,9 +53,10 @@ Public Class PrintTests
         Assert.Contains("R29C4: 第2页，共2页", Preview(1))
         Assert.Equal(2, Pages(Window.BT打印, "打印").Length)
 
+        ' Whole days, whatever time of day the pickers hold.
         Window.Chb申请时间.Checked = True
-        Window.DTPBegin.Value = Now.AddDays(-2.5)
-        Window.DTPEnd.Value = Now.AddMinutes(1)
+        Window.DTPBegin.Value = Now.AddDays(-2)
+        Window.DTPEnd.Value = Today
         Preview = Pages(Window.BT预览, "打印预览")
         Assert.Equal({"运动员1", "运动员2", "运动员3"}, Preview.Single.Split({vbCrLf, vbLf}, StringSplitOptions.None).Where(Function(L) L Like "R*C4: 运动员*").Select(Function(L) L.Split(" "c)(1)))
         Window.Chb学生类型.Checked = True

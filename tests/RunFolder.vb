@@ -123,6 +123,16 @@ Public MustInherit Class RunFolder
         Return Table.Rows
     End Function
 
+    ''' <summary>Another copy of the program saves to the database file: not while this one holds a reader open on it.</summary>
+    Protected Shared Sub OthersCanSave()
+        Using Database As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & PubAppPath & "/运动员注册.mdb;Default Timeout=1")
+            Database.Open()
+            Using Lock As New Mono.Data.Sqlite.SqliteCommand("BEGIN EXCLUSIVE; ROLLBACK", Database)
+                Lock.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList
             Open.Dispose()

@@ -42,7 +42,7 @@ Public Class UserTests
         Assert.Equal("用户名已经存在在！", Window.LabUserNameError.Text)
         Assert.Equal("密码不一致！", Window.LabPassWordError.Text)
         Assert.False(Window.BT保存.Enabled)
-        ' The check leaves the user table being read; another name is still saved.
+        OthersCanSave()
         Window = NewUser("赵老师", "pw1", "pw1")
         Assert.Equal("", Window.LabUserNameError.Text)
         Using Boxes As New Dialogs
@@ -146,8 +146,19 @@ Public Class UserTests
     Public Sub 删除用户要其密码且其运动员归管理员()
         LogIn("操作员", "123456")
         conn.SaveNewAthRegInfo()
-        LogIn("Administrator", "admin")
+        ' Administrator chosen with a single click, its password typed: the button is enabled, but it is not deleted.
         Dim Window As New DelUser
+        Window.Show()
+        Window.LvwUserList.Items.Cast(Of ListViewItem).First(Function(I) I.SubItems(1).Text = "Administrator").Selected = True
+        Window.TxtDelUserPWD.Text = "admin"
+        Using Boxes As New Dialogs
+            Window.BT删除用户.PerformClick()
+            Assert.Contains("不能删除", Boxes.Texts.Single)
+        End Using
+        Assert.Single(Rows("Select * from 用户表 where 用户名='Administrator'"))
+
+        LogIn("Administrator", "admin")
+        Window = New DelUser
         Window.Show()
         Dim Reviewer As ListViewItem = Window.LvwUserList.Items.Cast(Of ListViewItem).First(Function(I) I.SubItems(1).Text = "操作员")
         Reviewer.Selected = True
@@ -157,6 +168,7 @@ Public Class UserTests
             Window.BT删除用户.PerformClick()
             Assert.Equal("密码不正确！", Boxes.Texts.Single)
         End Using
+        OthersCanSave()
         Window.TxtDelUserPWD.Text = "123456"
         Using Boxes As New Dialogs
             Window.BT删除用户.PerformClick()
