@@ -27,7 +27,7 @@ Public Class ChangePWD
             Exit Sub
         End If
         PicChechPWD.Visible = True
-        If PicChechPWD.Image IsNot Nothing Then PicChechPWD.Image.Dispose()
+        PicChechPWD.Image.Dispose()
         ' Both boxes are trimmed before comparing, so an empty confirmation box counts as a
         ' mismatch while the first box has text.
         If TxtNewPWDOne.Text.Trim.Trim = TxtNewPWDTwo.Text.Trim Then
@@ -46,7 +46,7 @@ Public Class ChangePWD
             Exit Sub
         End If
         PicOLDPWD.Visible = True
-        If PicOLDPWD.Image IsNot Nothing Then PicOLDPWD.Image.Dispose()
+        PicOLDPWD.Image.Dispose()
         ' Spaces around the typed old password are ignored by this check.
         If TxtOldPWD.Text.Trim = PubPassWord Then
             PicOLDPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\OK.PNG"))

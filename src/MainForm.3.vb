@@ -354,7 +354,7 @@ Partial Public Class MainForm
         Lab注册证号.Visible = False
         ' The last five characters are compared with the pending tag. When it matches, the tag is
         ' removed before editing.
-        If Mid(Lab注册证号.Text.Trim, Lab注册证号.Text.Trim.Length - 4, 5) = "【待审核】" Then
+        If Lab注册证号.Text.Trim.EndsWith("【待审核】") Then
             Txt注册证号.Text = Mid(Lab注册证号.Text.Trim, 1, Lab注册证号.Text.Trim.Length - 5)
         Else
             Txt注册证号.Text = Lab注册证号.Text.Trim
@@ -457,7 +457,7 @@ Partial Public Class MainForm
             BT未通过.Enabled = True
             BT通过.Enabled = True
             '创建一个新的注册证号
-            If Mid(Pub注册证号.Trim, Pub注册证号.Trim.Length - 3) = "XXXX" Then
+            If Pub注册证号.Trim.EndsWith("XXXX") Then
                 TxtNew注册证号.Text = conn.CreatNew注册证号(Pub注册证号)
             Else
                 TxtNew注册证号.Text = Pub注册证号.Trim

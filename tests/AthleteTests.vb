@@ -85,7 +85,7 @@ Public Class AthleteTests
         End Using
         Assert.Equal(PubNewID, Rows("Select 注册证号 from 注册信息 where 姓名='李四'")(0)(0))
 
-        ' A typed number of under four characters, kept with Cancel.
+        ' A typed number of under four characters, kept with Cancel, then edited again and reviewed.
         Window.BT新建.PerformClick()
         Enter(Window, "2026004", "120102200601010012", "周七")
         Window.Txt注册证号.Text = "A1"
@@ -93,6 +93,15 @@ Public Class AthleteTests
             Window.BTSaveAthReg.PerformClick()
         End Using
         Assert.Equal("A1", Rows("Select 注册证号 from 注册信息 where 姓名='周七'")(0)(0))
+        Raise(Window, "Lab注册证号_DoubleClick", Window.Lab注册证号, EventArgs.Empty)
+        Assert.Equal("A1", Window.Txt注册证号.Text)
+        Using Boxes As New Dialogs
+            Window.BT审核.PerformClick()
+        End Using
+        Window.BT审核人.PerformClick()
+        Window.Txt审核人密码.Text = "123456"
+        Raise(Window, "Txt审核人密码_KeyPress", Window.Txt审核人密码, New KeyPressEventArgs(Chr(13)))
+        Assert.Equal("A1", Window.TxtNew注册证号.Text)
     End Sub
 
     <Fact>
