@@ -95,12 +95,7 @@ Public Class AthleteTests
         Assert.Equal("A1", Rows("Select 注册证号 from 注册信息 where 姓名='周七'")(0)(0))
         Raise(Window, "Lab注册证号_DoubleClick", Window.Lab注册证号, EventArgs.Empty)
         Assert.Equal("A1", Window.Txt注册证号.Text)
-        Using Boxes As New Dialogs
-            Window.BT审核.PerformClick()
-        End Using
-        Window.BT审核人.PerformClick()
-        Window.Txt审核人密码.Text = "123456"
-        Raise(Window, "Txt审核人密码_KeyPress", Window.Txt审核人密码, New KeyPressEventArgs(Chr(13)))
+        ConfirmReviewer(Window)
         Assert.Equal("A1", Window.TxtNew注册证号.Text)
     End Sub
 

@@ -5,12 +5,7 @@ Public Class DataTests
     Public Sub 数据统计按审核结果和条件计数()
         Dim Window As MainForm = TwoAthletes()
         Show(Window, "张三")
-        Using Boxes As New Dialogs
-            Window.BT审核.PerformClick()
-        End Using
-        Window.BT审核人.PerformClick()
-        Window.Txt审核人密码.Text = "123456"
-        Raise(Window, "Txt审核人密码_KeyPress", Window.Txt审核人密码, New KeyPressEventArgs(Chr(13)))
+        ConfirmReviewer(Window)
         Window.BT全部正确.PerformClick()
         Window.BT通过.PerformClick()
         Dim Stats As New DataCal

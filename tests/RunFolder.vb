@@ -109,6 +109,16 @@ Public MustInherit Class RunFolder
         Raise(Window, "DGV注册信息_DoubleClick", Window.DGV注册信息, EventArgs.Empty)
     End Sub
 
+    ''' <summary>Opens the review of the athlete shown and confirms 操作员 as the reviewer.</summary>
+    Protected Shared Sub ConfirmReviewer(ByVal Window As MainForm)
+        Using Boxes As New Dialogs
+            Window.BT审核.PerformClick()
+        End Using
+        Window.BT审核人.PerformClick()
+        Window.Txt审核人密码.Text = "123456"
+        Raise(Window, "Txt审核人密码_KeyPress", Window.Txt审核人密码, New KeyPressEventArgs(Chr(13)))
+    End Sub
+
     ''' <summary>Runs a private event handler of a form, as its event would.</summary>
     Protected Shared Sub Raise(ByVal Target As Object, ByVal Handler As String, ByVal Sender As Object, ByVal Args As EventArgs)
         Target.GetType.GetMethod(Handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {Sender, Args})
