@@ -69,7 +69,7 @@ Partial Class MainForm
     Friend WithEvents PIC身份证 As System.Windows.Forms.PictureBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 系统设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 用管理户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 用户管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 添加用户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 删除用户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 修改密码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

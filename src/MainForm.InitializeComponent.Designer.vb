@@ -24,7 +24,7 @@ Partial Class MainForm
         Me.TopToolStripPanel = New System.Windows.Forms.ToolStripPanel()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.系统设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.用管理户ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.用户管理ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.添加用户ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.删除用户ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.修改密码ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -252,18 +252,18 @@ Partial Class MainForm
         '
         '系统设置ToolStripMenuItem
         '
-        Me.系统设置ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.用管理户ToolStripMenuItem, Me.数据维护ToolStripMenuItem})
+        Me.系统设置ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.用户管理ToolStripMenuItem, Me.数据维护ToolStripMenuItem})
         Me.系统设置ToolStripMenuItem.Name = "系统设置ToolStripMenuItem"
         Me.系统设置ToolStripMenuItem.Size = New System.Drawing.Size(81, 24)
         Me.系统设置ToolStripMenuItem.Text = "系统设置"
         '
-        '用管理户ToolStripMenuItem
+        '用户管理ToolStripMenuItem
         '
-        Me.用管理户ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.添加用户ToolStripMenuItem, Me.删除用户ToolStripMenuItem, Me.修改密码ToolStripMenuItem})
-        Me.用管理户ToolStripMenuItem.Image = CType(resources.GetObject("用管理户ToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.用管理户ToolStripMenuItem.Name = "用管理户ToolStripMenuItem"
-        Me.用管理户ToolStripMenuItem.Size = New System.Drawing.Size(144, 26)
-        Me.用管理户ToolStripMenuItem.Text = "用户管理"
+        Me.用户管理ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.添加用户ToolStripMenuItem, Me.删除用户ToolStripMenuItem, Me.修改密码ToolStripMenuItem})
+        Me.用户管理ToolStripMenuItem.Image = CType(resources.GetObject("用户管理ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.用户管理ToolStripMenuItem.Name = "用户管理ToolStripMenuItem"
+        Me.用户管理ToolStripMenuItem.Size = New System.Drawing.Size(144, 26)
+        Me.用户管理ToolStripMenuItem.Text = "用户管理"
         '
         '添加用户ToolStripMenuItem
         '
