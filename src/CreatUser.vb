@@ -68,7 +68,7 @@ Public Class CreatUser
         End If
     End Sub
     '检查密码
-    Private Sub TxtPasesWord2_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtPassWord2.Validating
+    Private Sub TxtPassWord2_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtPassWord2.Validating
         ' Both boxes are compared trimmed, the same way the password is saved. An empty password
         ' is refused.
         If TxtPassWord1.Text.Trim = TxtPassWord2.Text.Trim And TxtPassWord1.Text.Trim <> "" Then

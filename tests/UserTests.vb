@@ -11,7 +11,7 @@ Public Class UserTests
         Raise(Window, "TxtUserName_Validating", Window.TxtUserName, New CancelEventArgs)
         Window.TxtPassWord1.Text = Password
         Window.TxtPassWord2.Text = Confirm
-        Raise(Window, "TxtPasesWord2_Validating", Window.TxtPassWord2, New CancelEventArgs)
+        Raise(Window, "TxtPassWord2_Validating", Window.TxtPassWord2, New CancelEventArgs)
         Return Window
     End Function
 
