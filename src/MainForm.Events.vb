@@ -47,7 +47,7 @@ Partial Public Class MainForm
                         Exit Sub
                     End If
                     '日期检查
-                    Dim j, S1 As Integer
+                    Dim j, ChkNum As Integer
                     Select Case Val(Mid(SfzTxt.Text.Trim, 9, 2))
                         Case 1, 3, 5, 7, 8, 10, 12
                             If (Val(Mid(SfzTxt.Text.Trim, 11, 2)) < 1) Or (Val(Mid(SfzTxt.Text.Trim, 11, 2)) > 31) Then
@@ -87,42 +87,42 @@ Partial Public Class MainForm
                     ' number.
                     SfzTxt.Text = Mid(SfzTxt.Text, 1, 6) & "19" & Mid(SfzTxt.Text, 7, 9)
                     '检查位数等都没问题，进行校验位检查
-                    j = 1 : S1 = 0 : j = 1
+                    j = 1 : ChkNum = 0
                     ' Digit 18-j is weighted by (2^j) Mod 11, because ^ binds tighter than Mod. j
                     ' counts from the right of the 17-digit body: j=1 gives 2, j=2 gives 4, j=3
                     ' gives 8, j=4 gives 16 Mod 11 = 5.
                     Do Until j > 17
-                        S1 += Val(Mid(SfzTxt.Text, 18 - j, 1)) * (2 ^ j Mod 11)
+                        ChkNum += Val(Mid(SfzTxt.Text, 18 - j, 1)) * (2 ^ j Mod 11)
                         j = j + 1
                     Loop
-                    ' The check value is (12 - S1 Mod 11) Mod 11, with 10 written as X. Remainder
-                    ' 2 gives 10, hence "X". Remainder 0 gives 1 and remainder 1 gives 0.
-                    If S1 Mod 11 = 2 Then
+                    ' The check value is (12 - ChkNum Mod 11) Mod 11, with 10 written as X.
+                    ' Remainder 2 gives 10, hence "X". Remainder 0 gives 1 and remainder 1 gives 0.
+                    If ChkNum Mod 11 = 2 Then
                         SfzTxt.Text = SfzTxt.Text & "X"
                     Else
-                        SfzTxt.Text = SfzTxt.Text & CStr((12 - (S1 Mod 11)) Mod 11)
+                        SfzTxt.Text = SfzTxt.Text & CStr((12 - (ChkNum Mod 11)) Mod 11)
                     End If
                 Else
                     '18位检查
-                    Dim StrSfz As String
+                    Dim LastChr As String
                     Dim j As Integer
-                    Dim String1 As Integer
-                    Dim String2 As String
+                    Dim ChkNum As Integer
+                    Dim ChkCHR As String
                     ' Upper-casing lets a lower-case x match the computed "X".
-                    StrSfz = UCase(Mid(SfzTxt.Text.Trim, 18, 1))
-                    j = 1 : String1 = 0 : String2 = "" : j = 1
+                    LastChr = UCase(Mid(SfzTxt.Text.Trim, 18, 1))
+                    j = 1 : ChkNum = 0 : ChkCHR = ""
                     Do Until j > 17
-                        String1 += Val(Mid(SfzTxt.Text, 18 - j, 1)) * (2 ^ j Mod 11)
+                        ChkNum += Val(Mid(SfzTxt.Text, 18 - j, 1)) * (2 ^ j Mod 11)
                         j = j + 1
                     Loop
-                    If String1 Mod 11 = 2 Then
-                        String2 = "X"
+                    If ChkNum Mod 11 = 2 Then
+                        ChkCHR = "X"
                     Else
                         ' Str puts a leading space before non-negative numbers; Trim removes it so
                         ' the one-character comparison can match.
-                        String2 = Str((12 - String1 Mod 11) Mod 11).Trim
+                        ChkCHR = Str((12 - ChkNum Mod 11) Mod 11).Trim
                     End If
-                    If Not StrSfz = String2 Then
+                    If Not LastChr = ChkCHR Then
                         errp.SetError(sender, "身份证号输入有误，请检查！")
                         e.Cancel = True
                         Exit Sub
