@@ -46,9 +46,8 @@ Partial Public Class MainForm
 
     Private Sub Txt审核人密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt审核人密码.KeyPress
         '审核用户登陆界面
-        Dim xede As Integer = Asc(e.KeyChar)
         '用户输入密码后  回车  进行密码确认输入
-        If xede = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             '如果密码确认正确，则切换“审核人审核按钮”及隐藏用户列表
             If Txt审核人密码.Text.Trim = PubCHKPWD Then
                 BT审核人.Text = PubCHKName.Trim  '将当前审核人的姓名赋值给按钮标题
