@@ -66,16 +66,16 @@ Public Class Print
             MsgBox("没有符合您要打印的记录，请检查！", MsgBoxStyle.Information)
             Exit Sub
         End If
-        Dim x2 As EXCEL.Application = CreateObject("excel.application")
-        Dim x3 As EXCEL.Workbook = x2.Workbooks.Open(PubAppPath & "\打印模板.XLS")
-        Dim xs3 As EXCEL.Worksheet = x3.Worksheets("上报汇总表")
+        Dim myExcel As EXCEL.Application = CreateObject("excel.application")
+        Dim myBook As EXCEL.Workbook = myExcel.Workbooks.Open(PubAppPath & "\打印模板.XLS")
+        Dim mySheet As EXCEL.Worksheet = myBook.Worksheets("上报汇总表")
         '计数
         Dim PrintIndex As Integer = 1, MaxlineIndex As Integer = 1
-        Dim data As Array = Nothing, startIndex As String = 0
+        Dim data As Array = Nothing, startIndex As Integer = 0
         ''每页最大有效行数25行
         MaxlineIndex = Math.Ceiling(REC.Count / 25)
-        xs3.Cells(2, 3).Value = PubQXSCHOOL
-        xs3.Cells(2, 7).Value = "打印日期：" & Format(Now.Date, "yyyy年MM月dd日")
+        mySheet.Cells(2, 3).Value = PubQXSCHOOL
+        mySheet.Cells(2, 7).Value = "打印日期：" & Format(Now.Date, "yyyy年MM月dd日")
         Dim ii As Integer = 4, kk As Integer = 1
         '准备填写内容
 
@@ -87,7 +87,7 @@ Public Class Print
             Do While ii <= 28
                 kk = 1
                 Do While kk <= 8
-                    xs3.Cells(ii, kk).Value = ""
+                    mySheet.Cells(ii, kk).Value = ""
                     kk += 1
                 Loop
                 ii += 1
@@ -100,48 +100,48 @@ Public Class Print
             For i As Integer = startIndex To REC.Count - 1
                 ' Each record is one comma-separated string, read by field position 0 to 7.
                 data = REC(i).ToString.Split(",")
-                xs3.Cells(ii, 1).Value = Mid(conn.Get注册项目列表项(data(4)), 4).Trim
-                xs3.Cells(ii, 2).Value = Mid(conn.Get选手类型列表项(data(5)), 4).Trim
+                mySheet.Cells(ii, 1).Value = Mid(conn.Get注册项目列表项(data(4)), 4).Trim
+                mySheet.Cells(ii, 2).Value = Mid(conn.Get选手类型列表项(data(5)), 4).Trim
                 ' Only type codes 01 to 05 fill the school column; any other code leaves it blank.
                 Select Case data(5)
                     Case "01", "02"
-                        xs3.Cells(ii, 3).Value = Mid(conn.Get区县列表项(data(3)), 4).Trim & Mid(conn.Get学校列表项(data(6), (data(5)), (data(3))), 6).Trim
+                        mySheet.Cells(ii, 3).Value = Mid(conn.Get区县列表项(data(3)), 4).Trim & Mid(conn.Get学校列表项(data(6), data(5), data(3)), 6).Trim
                     Case "03", "04", "05"
-                        xs3.Cells(ii, 3).Value = Mid(conn.Get学校列表项(data(6), data(5), data(3)), 4).Trim
+                        mySheet.Cells(ii, 3).Value = Mid(conn.Get学校列表项(data(6), data(5), data(3)), 4).Trim
                 End Select
-                xs3.Cells(ii, 4).Value = data(1).ToString.Trim
-                xs3.Cells(ii, 5).Value = data(2).ToString.Trim
-                xs3.Cells(ii, 6).Value = data(0).ToString.Trim
-                xs3.Cells(ii, 7).Value = data(7).ToString.Trim
+                mySheet.Cells(ii, 4).Value = data(1).ToString.Trim
+                mySheet.Cells(ii, 5).Value = data(2).ToString.Trim
+                mySheet.Cells(ii, 6).Value = data(0).ToString.Trim
+                mySheet.Cells(ii, 7).Value = data(7).ToString.Trim
                 startIndex = i
                 ii += 1
                 If ii > 28 Then Exit For
             Next
-            xs3.Cells(29, 4).Value = "第" & PrintIndex & "页，共" & MaxlineIndex & "页"
+            mySheet.Cells(29, 4).Value = "第" & PrintIndex & "页，共" & MaxlineIndex & "页"
             ii = 4
             startIndex += 1
 
             ' Excel is shown only while a page is previewed, then hidden again.
             If PrintYN Then
-                x2.Visible = True
-                xs3.PrintPreview()
-                x2.Visible = False
+                myExcel.Visible = True
+                mySheet.PrintPreview()
+                myExcel.Visible = False
             Else
-                x2.Visible = False
-                xs3.PrintOut()
+                myExcel.Visible = False
+                mySheet.PrintOut()
             End If
 
         Next
         ' Alerts are off so closing the filled template does not stop on a save prompt.
-        x2.DisplayAlerts = False    '''''''不显示警告信息
-        x3.RunAutoMacros(EXCEL.XlRunAutoMacro.xlAutoClose)
-        x3.Close()
-        x3 = Nothing
-        x2.DisplayAlerts = True     ''''显示警告信息
-        x2.Quit()
+        myExcel.DisplayAlerts = False    '''''''不显示警告信息
+        myBook.RunAutoMacros(EXCEL.XlRunAutoMacro.xlAutoClose)
+        myBook.Close()
+        myBook = Nothing
+        myExcel.DisplayAlerts = True     ''''显示警告信息
+        myExcel.Quit()
 
 
-        x2 = Nothing
+        myExcel = Nothing
     End Sub
     Private Function MakeSQL() As String
         Dim sqlstr As String = ""
