@@ -92,8 +92,8 @@ Public Class PrintAthReg
     End Sub
 
     Private Sub Txt密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt密码.KeyPress
-        ' Only Enter (character 13) submits. The password is compared after trimming.
-        If Asc(e.KeyChar) = 13 Then
+        ' Only Enter submits. The password is compared after trimming.
+        If Asc(e.KeyChar) = Keys.Enter Then
             If Txt密码.Text.Trim = PubCHKPWD Then
                 BT制证人.Text = PubCHKName.Trim
                 Cob用户列表.Visible = False
@@ -212,7 +212,7 @@ Public Class PrintAthReg
         ' Counts the pictures inserted so far on the sheet, so the Select Case blocks can name the
         ' shape that was just inserted. This relies on Excel naming inserted pictures "Picture 1",
         ' "Picture 2" and so on, in insertion order.
-        Dim Image1Sign As Integer = 0
+        Dim PictureCount As Integer = 0
         Dim TeamName() As String = Nothing
         ' Each pass uses up to four records. subscript is advanced by hand after cards one to
         ' three, and by Next after card four. With ten records the passes start at 0, 4 and 8, and
@@ -221,13 +221,13 @@ Public Class PrintAthReg
 
             ' A new Excel instance and a fresh copy of the template are opened for every group of
             ' four.
-            Dim myExcel As Excel.Application = CType(CreateObject("Excel.Application"), Excel.Application)
+            Dim myExcel As Excel.Application = CreateObject("Excel.Application")
             Dim myBook As Excel.Workbook = myExcel.Workbooks.Open(PubAppPath + "\打印模板.xls")
             Dim mySheet As Excel.Worksheet
 
             '选择Sheet 
             mySheet = myBook.Worksheets("注册证")
-            Image1Sign = 0
+            PictureCount = 0
 
             ' Blanks every field cell of all four slots first, so slots left unfilled on the last
             ' sheet print empty.
@@ -264,7 +264,7 @@ Public Class PrintAthReg
             mySheet.Cells(19, 4).Value = ""
 
 
-            Dim LineN As String() = PrintLIST(subscript).ToString.Split(CChar(","))
+            Dim LineN As String() = PrintLIST(subscript).ToString.Split(","c)
             ' Mid(..., 4) drops the first three characters of the list item, so Mid("ab xyz", 4)
             ' gives "xyz".
             mySheet.Cells(3, 2).Value = Mid(conn.Get注册项目列表项(LineN(0)), 4)
@@ -303,10 +303,10 @@ Public Class PrintAthReg
             mySheet.Shapes.Item("Picture 1").LockAspectRatio = MsoTriState.msoFalse
             mySheet.Shapes.Item("picture 1").Height = 148
             mySheet.Shapes.Item("Picture 1").Width = 234
-            Image1Sign += 1
+            PictureCount += 1
 
             ''添加队名图片处理-----
-            TeamName = LineN(5).Trim.Split(CChar("-"))
+            TeamName = LineN(5).Trim.Split("-"c)
             ' Field 5 is split on "-", and its fourth part names the logo file. A team string with
             ' fewer than four parts throws here. Without a logo file the text goes into the card's
             ' bottom cell instead, and the counter is not advanced.
@@ -317,7 +317,7 @@ Public Class PrintAthReg
                 mySheet.Shapes.Item("Picture 2").LockAspectRatio = MsoTriState.msoFalse
                 mySheet.Shapes.Item("picture 2").Height = 30
                 mySheet.Shapes.Item("Picture 2").Width = 60
-                Image1Sign += 1
+                PictureCount += 1
             Else
                 mySheet.Cells(9, 1).Value = TeamName(3)
             End If
@@ -344,7 +344,7 @@ Public Class PrintAthReg
             End If
 
             '第二张
-            LineN = PrintLIST(subscript).ToString.Split(CChar(","))
+            LineN = PrintLIST(subscript).ToString.Split(","c)
             mySheet.Cells(3, 5).Value = Mid(conn.Get注册项目列表项(LineN(0)), 4)
             mySheet.Cells(4, 5).Value = Mid(conn.Get区县列表项(LineN(1)), 4)
             ''player info
@@ -369,9 +369,9 @@ Public Class PrintAthReg
             End If
 
             ' The second photo is "Picture 2" when card one had no logo and "Picture 3" when it
-            ' had one. For example, a logo on card one leaves Image1Sign at 2 here, so "Picture 3"
-            ' is the shape moved.
-            Select Case Image1Sign
+            ' had one. For example, a logo on card one leaves PictureCount at 2 here, so
+            ' "Picture 3" is the shape moved.
+            Select Case PictureCount
                 Case 1
                     mySheet.Shapes.Item("Picture 2").Top = 0
                     mySheet.Shapes.Item("Picture 2").Left = 301
@@ -385,13 +385,13 @@ Public Class PrintAthReg
                     mySheet.Shapes.Item("picture 3").Height = 148
                     mySheet.Shapes.Item("Picture 3").Width = 234
             End Select
-            Image1Sign += 1
+            PictureCount += 1
 
             '添加队名图片处理-----
-            TeamName = LineN(5).Trim.Split(CChar("-"))
+            TeamName = LineN(5).Trim.Split("-"c)
             If My.Computer.FileSystem.FileExists(PubAppPath & "\image\" & TeamName(3) & ".png") Then
                 mySheet.Pictures.Insert(PubAppPath & "\image\" & TeamName(3) & ".png")
-                Select Case Image1Sign
+                Select Case PictureCount
                     Case 2
                         mySheet.Shapes.Item("Picture 3").Top = 316
                         mySheet.Shapes.Item("Picture 3").Left = 309
@@ -406,7 +406,7 @@ Public Class PrintAthReg
                         mySheet.Shapes.Item("picture 4").Height = 30
                         mySheet.Shapes.Item("Picture 4").Width = 60
                 End Select
-                Image1Sign += 1
+                PictureCount += 1
             Else
                 mySheet.Cells(9, 4).Value = TeamName(3)
             End If
@@ -429,7 +429,7 @@ Public Class PrintAthReg
             End If
 
             '第三张
-            LineN = PrintLIST(subscript).ToString.Split(CChar(","))
+            LineN = PrintLIST(subscript).ToString.Split(","c)
             mySheet.Cells(13, 2).Value = Mid(conn.Get注册项目列表项(LineN(0)), 4)
             mySheet.Cells(14, 2).Value = Mid(conn.Get区县列表项(LineN(1)), 4)
             ''player info
@@ -454,7 +454,7 @@ Public Class PrintAthReg
             End If
 
 
-            Select Case Image1Sign
+            Select Case PictureCount
                 Case 2
                     mySheet.Shapes.Item("Picture 3").Top = 411
                     mySheet.Shapes.Item("Picture 3").Left = 0
@@ -474,14 +474,14 @@ Public Class PrintAthReg
                     mySheet.Shapes.Item("picture 5").Height = 148
                     mySheet.Shapes.Item("Picture 5").Width = 234
             End Select
-            Image1Sign += 1
+            PictureCount += 1
 
             '添加队名图片处理
-            TeamName = LineN(5).Trim.Split(CChar("-"))
+            TeamName = LineN(5).Trim.Split("-"c)
             If My.Computer.FileSystem.FileExists(PubAppPath & "\image\" & TeamName(3) & ".png") Then
                 mySheet.Pictures.Insert(PubAppPath & "\image\" & TeamName(3) & ".png")
 
-                Select Case Image1Sign
+                Select Case PictureCount
                     Case 3
                         mySheet.Shapes.Item("Picture 4").Top = 726
                         mySheet.Shapes.Item("Picture 4").Left = 8
@@ -503,7 +503,7 @@ Public Class PrintAthReg
                         mySheet.Shapes.Item("picture 6").Height = 30
                         mySheet.Shapes.Item("Picture 6").Width = 60
                 End Select
-                Image1Sign += 1
+                PictureCount += 1
             Else
                 mySheet.Cells(19, 1).Value = TeamName(3)
             End If
@@ -526,7 +526,7 @@ Public Class PrintAthReg
             End If
 
             '第四张
-            LineN = PrintLIST(subscript).ToString.Split(CChar(","))
+            LineN = PrintLIST(subscript).ToString.Split(","c)
             mySheet.Cells(13, 5).Value = Mid(conn.Get注册项目列表项(LineN(0)), 4)
             mySheet.Cells(14, 5).Value = Mid(conn.Get区县列表项(LineN(1)), 4)
             ''player info
@@ -550,7 +550,7 @@ Public Class PrintAthReg
                 mySheet.Pictures.Insert(PubAppPath & "\image\noId.png")
             End If
 
-            Select Case Image1Sign
+            Select Case PictureCount
                 Case 3
                     mySheet.Shapes.Item("Picture 4").Top = 411
                     mySheet.Shapes.Item("Picture 4").Left = 301
@@ -576,14 +576,14 @@ Public Class PrintAthReg
                     mySheet.Shapes.Item("picture 7").Height = 148
                     mySheet.Shapes.Item("Picture 7").Width = 234
             End Select
-            Image1Sign += 1
+            PictureCount += 1
 
             '添加队名图片处理
-            TeamName = LineN(5).Trim.Split(CChar("-"))
+            TeamName = LineN(5).Trim.Split("-"c)
             If My.Computer.FileSystem.FileExists(PubAppPath & "\image\" & TeamName(3) & ".png") Then
                 mySheet.Pictures.Insert(PubAppPath & "\image\" & TeamName(3) & ".png")
 
-                Select Case Image1Sign
+                Select Case PictureCount
                     Case 4
                         mySheet.Shapes.Item("Picture 5").Top = 726
                         mySheet.Shapes.Item("Picture 5").Left = 309
@@ -610,7 +610,7 @@ Public Class PrintAthReg
                         mySheet.Shapes.Item("picture 8").Height = 30
                         mySheet.Shapes.Item("Picture 8").Width = 60
                 End Select
-                Image1Sign += 1
+                PictureCount += 1
             Else
                 mySheet.Cells(19, 4).Value = TeamName(3)
             End If
