@@ -23,7 +23,6 @@ Public Class BaseDataSet
         ' keeps the hint unmasked.
         If TxtPassWord.Text.Trim = "" Then
             TxtPassWord.PasswordChar = Nothing
-            TxtPassWord.PasswordChar = Nothing
             TxtPassWord.Text = "请输入管理员密码"
             TxtPassWord.SelectAll()
         ElseIf TxtPassWord.Text.Trim = "请输入管理员密码" Then

@@ -30,7 +30,7 @@ Public Class ChangePWD
         PicChechPWD.Image.Dispose()
         ' Both boxes are trimmed before comparing, so an empty confirmation box counts as a
         ' mismatch while the first box has text.
-        If TxtNewPWDOne.Text.Trim.Trim = TxtNewPWDTwo.Text.Trim Then
+        If TxtNewPWDOne.Text.Trim = TxtNewPWDTwo.Text.Trim Then
             PicChechPWD.Image = Image.FromFile(RealPath(PubAppPath & "\image\OK.PNG"))
             PicTwo = True
         Else

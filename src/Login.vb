@@ -13,7 +13,7 @@ Public Class Login
     Private Sub ShowUserInfo()
         CobUserNameList.Text = PubCurUser
         If PubShowPWD = True Then
-            Chb记住密码.Checked = TRUE
+            Chb记住密码.Checked = True
             TxtPassWord.Text = PubPassWord
         Else
             Chb记住密码.Checked = False

@@ -7,11 +7,11 @@ Module Main
     Public PubAppPath As String = CurDir()
     Public PubACDBName As String = PubAppPath & "\运动员注册.MDB"
     Public PubACPassWord As String = "YOUR_DB_PASSWORD"
-    Public PubDBOK As Boolean = FALSE
+    Public PubDBOK As Boolean = False
 
     Public PubPhotoPath As String = ""
     Public PubScanPath As String = ""
-    Public PubSFZCheckResult As Boolean = FALSE
+    Public PubSFZCheckResult As Boolean = False
 
     Public PubQXSCHOOL As String = "和平区"
 
@@ -20,19 +20,19 @@ Module Main
     Public PubCurUser As String = "Administrator"
     Public PubCurUserType As String = "管理员"
     Public PubAdminPWD As String = ""
-    Public PubShowPWD As Boolean = FALSE
+    Public PubShowPWD As Boolean = False
     Public PubPassWord As String = ""
-    Public PubPwdLOCK As Boolean = FALSE
+    Public PubPwdLOCK As Boolean = False
 
-    Public PubLoginOK As Boolean = FALSE
+    Public PubLoginOK As Boolean = False
     Public PubQues1 As String = ""
     Public PubQues2 As String = ""
     Public PubQues3 As String = ""
     Public PubAns1 As String = ""
     Public PubAns2 As String = ""
     Public PubAns3 As String = ""
-    Public PubNewUserOK As Boolean = FALSE
-    Public PubSchoolFlag As Boolean = FALSE
+    Public PubNewUserOK As Boolean = False
+    Public PubSchoolFlag As Boolean = False
     Public PubCHKID As String = ""
     Public PubCHKName As String = ""
     Public PubCHKPWD As String = ""
