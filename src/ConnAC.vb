@@ -1675,7 +1675,7 @@ Public Class ConnAC
 
     End Sub
 
-    Public Function Get所有已经注册运动员信息(ByVal CLB As CheckedListBox, ByVal SQLstring As String) As CheckedListBox
+    Public Function Get所有已经注册运动员信息(ByVal CLB As CheckedListBox, ByVal Filter As String) As CheckedListBox
         If CONN.State = ConnectionState.Closed Then CONN.Open()
         If Not DSAC Is Nothing Then DSAC.Clear()
         CLB.Items.Clear()
@@ -1694,7 +1694,7 @@ Public Class ConnAC
 
         Dim I As Integer
         For I = 0 To AthTable.Rows.Count - 1
-            Select Case SQLstring
+            Select Case Filter
                 Case "All"
                     CLB.Items.Add(AthTable.Rows(I).Item("注册证号").ToString.Trim & " , " & AthTable.Rows(I).Item("姓名").ToString.Trim & " , " & AthTable.Rows(I).Item("身份证号").ToString.Trim, False)
                 Case "NoPrint"
@@ -1718,7 +1718,7 @@ Public Class ConnAC
 
     End Function
 
-    Public Function Get项目代码制证(ByVal CLB As CheckedListBox, ByVal SQLstring As String) As CheckedListBox
+    Public Function Get项目代码制证(ByVal CLB As CheckedListBox, ByVal 项目代码 As String) As CheckedListBox
         If CONN.State = ConnectionState.Closed Then CONN.Open()
         If Not DSAC Is Nothing Then DSAC.Clear()
         CLB.Items.Clear()
@@ -1730,7 +1730,7 @@ Public Class ConnAC
         Dim DATAADR As OleDbDataAdapter
         CMDBUILDER = New OleDbCommandBuilder
         DATAADR = New OleDbDataAdapter(SQL, CONN.ConnectionString)
-        DATAADR.SelectCommand.Parameters.AddWithValue("?", SQLstring)
+        DATAADR.SelectCommand.Parameters.AddWithValue("?", 项目代码)
         DATAADR.Fill(DSAC, "注册信息")
 
         AthTable = DSAC.Tables("注册信息")
@@ -1749,7 +1749,7 @@ Public Class ConnAC
 
     End Function
 
-    Public Function Get选手类型制证(ByVal CLB As CheckedListBox, ByVal SQLstring As String) As CheckedListBox
+    Public Function Get选手类型制证(ByVal CLB As CheckedListBox, ByVal 选手类型 As String) As CheckedListBox
         If CONN.State = ConnectionState.Closed Then CONN.Open()
         If Not DSAC Is Nothing Then DSAC.Clear()
         CLB.Items.Clear()
@@ -1761,7 +1761,7 @@ Public Class ConnAC
         Dim DATAADR As OleDbDataAdapter
         CMDBUILDER = New OleDbCommandBuilder
         DATAADR = New OleDbDataAdapter(SQL, CONN.ConnectionString)
-        DATAADR.SelectCommand.Parameters.AddWithValue("?", SQLstring)
+        DATAADR.SelectCommand.Parameters.AddWithValue("?", 选手类型)
         DATAADR.Fill(DSAC, "注册信息")
 
         AthTable = DSAC.Tables("注册信息")
