@@ -1238,9 +1238,7 @@ Public Class ConnAC
 
         ConnInput.Open()
 
-        Dim TableX As DataTable = New DataTable
-        TableX.Clear()
-        TableX = GetAllAthInfo(ConnInput)
+        Dim TableX As DataTable = GetAllAthInfo(ConnInput)
         ConnInput.Close()
 
         Dim I As Integer
@@ -1259,7 +1257,7 @@ Public Class ConnAC
     Public Function GetAllAthInfo(ByVal Conn2 As OleDbConnection) As DataTable
         If Conn2.State = ConnectionState.Closed Then Conn2.Open()
 
-        Dim Conn_Input As DataTable = New DataTable
+        Dim Conn_Input As DataTable
 
         Dim CMDBUILDER As OleDbCommandBuilder
         Dim DATAADR As OleDbDataAdapter
@@ -1409,8 +1407,7 @@ Public Class ConnAC
 
         ConnInput.Open()
 
-        Dim TableOth As DataTable = New DataTable
-        TableOth = GetAllOthInfo(ConnInput)
+        Dim TableOth As DataTable = GetAllOthInfo(ConnInput)
         ConnInput.Close()
 
         Dim I As Integer
